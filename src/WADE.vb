@@ -1,0 +1,5 @@
+''' <summary>
+''' All behaviour lives in the designer: a docked browser loading one remote page.
+''' </summary>
+Public Class WADE
+End Class

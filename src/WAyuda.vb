@@ -1,0 +1,5 @@
+''' <summary>
+''' All behaviour lives in the designer: the online manual loads when shown.
+''' </summary>
+Public Class WAyuda
+End Class
