@@ -4,8 +4,8 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Answers the program's modal windows as a user would: each file dialog takes the next path
-''' (Nothing cancels it) and each message box is read and closed. Every test closes what it opened.
+''' Answers the program's modal windows as a user would: a file dialog is accepted with a path set
+''' beforehand, and each message box is read and closed. Every test closes what it opened.
 ''' </summary>
 Public MustInherit Class UiTest
     Implements IDisposable
@@ -21,11 +21,15 @@ Public MustInherit Class UiTest
         Return IO.Path.Combine(Dir, name)
     End Function
 
-    ''' <summary>Runs act and returns the texts of the message boxes it showed.</summary>
-    Protected Function Run(act As Action, ParamArray files() As String) As List(Of String)
+    ''' <summary>
+    ''' Runs act and returns the texts of the message boxes it showed. Each time act shows dialog,
+    ''' it is accepted with the next of files.
+    ''' </summary>
+    Protected Function Run(act As Action, dialog As FileDialog, ParamArray files() As String) As List(Of String)
         Dim messages As New List(Of String)
         Dim queue As New Queue(Of String)(files)
         Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        If queue.Count > 0 Then dialog.FileName = queue.Dequeue()
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
@@ -34,14 +38,8 @@ Public MustInherit Class UiTest
                         messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
                         f.Close()
                     ElseIf f.GetType().Name = "DialogForm" Then
-                        Dim dialog = DirectCast(f.GetType().GetField("owner", flags).GetValue(f), FileDialog)
-                        Dim file = queue.Dequeue()
-                        If file Is Nothing Then
-                            f.Close()
-                        Else
-                            dialog.FileName = file
-                            GetType(FileDialog).GetMethod("OnClickOpenSaveButton", flags).Invoke(dialog, {Nothing, EventArgs.Empty})
-                        End If
+                        GetType(FileDialog).GetMethod("OnClickOpenSaveButton", flags).Invoke(dialog, {Nothing, EventArgs.Empty})
+                        If queue.Count > 0 Then dialog.FileName = queue.Dequeue()
                     End If
                 Next
             End Sub
@@ -52,6 +50,10 @@ Public MustInherit Class UiTest
             t.Dispose()
         End Try
         Return messages
+    End Function
+
+    Protected Function Run(act As Action) As List(Of String)
+        Return Run(act, Nothing)
     End Function
 
     ''' <summary>Writes one value a line, as the program's WriteLine does, and returns the path.</summary>
