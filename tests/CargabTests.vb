@@ -78,21 +78,6 @@ Public Class CargabTests
         Assert.Equal(0, Count(Form.area3, Color.Red) + Count(Form.area3, Color.Black))
     End Sub
 
-    ''' <summary>Writes a model in the 36 x 8 layout of Guardar Modelo.</summary>
-    Private Function ModelFile(name As String) As String
-        Dim p = PathOf(name)
-        FileOpen(9, p, OpenMode.Output)
-        WriteLine(9, "Pozo 7", "*", "*", "*", "*", "Modelo", "*", "Wenner")
-        WriteLine(9, "AB/2", "Rho Med", "Rho Calc", "IP Med", "IP Calc", "h", "Rho", "Carg")
-        For i = 0 To 32
-            Dim layer = If(i < 2, {CStr(4 + i), CStr(50 + i), CStr(7 + i)}, {"*", "*", "*"})
-            WriteLine(9, CStr(i + 1), "100", "10000", "1", "0.1", layer(0), layer(1), layer(2))
-        Next
-        WriteLine(9, "/datos/res.txt", "/datos/ip.txt", "95", "85", "*", "*", "*", "*")
-        FileClose(9)
-        Return p
-    End Function
-
     Private Sub AssertModel()
         Assert.Equal("Pozo 7", Form._modelNameBox.Text)
         Assert.True(Form.wenn2.Checked)

@@ -63,6 +63,21 @@ Public MustInherit Class UiTest
         Return p
     End Function
 
+    ''' <summary>Writes a model in the 36 x 8 layout of Guardar Modelo.</summary>
+    Protected Function ModelFile(name As String) As String
+        Dim p = PathOf(name)
+        FileOpen(9, p, OpenMode.Output)
+        WriteLine(9, "Pozo 7", "*", "*", "*", "*", "Modelo", "*", "Wenner")
+        WriteLine(9, "AB/2", "Rho Med", "Rho Calc", "IP Med", "IP Calc", "h", "Rho", "Carg")
+        For i = 0 To 32
+            Dim layer = If(i < 2, {CStr(4 + i), CStr(50 + i), CStr(7 + i)}, {"*", "*", "*"})
+            WriteLine(9, CStr(i + 1), "100", "10000", "1", "0.1", layer(0), layer(1), layer(2))
+        Next
+        WriteLine(9, "/datos/res.txt", "/datos/ip.txt", "95", "85", "*", "*", "*", "*")
+        FileClose(9)
+        Return p
+    End Function
+
     ''' <summary>Reads a screen pixel of a control, at client coordinates.</summary>
     Protected Shared Function Pixel(c As Control, x As Integer, y As Integer) As Color
         Using bmp As New Bitmap(1, 1), g = Graphics.FromImage(bmp)
