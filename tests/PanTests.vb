@@ -3,6 +3,28 @@ Imports System.Linq
 Public Class PanTests
     Inherits UiTest
 
+    Private Shared Sub Xdotool(ParamArray args() As String)
+        Using p = Process.Start(New ProcessStartInfo("xdotool", String.Join(" ", args)) With {.UseShellExecute = False, .RedirectStandardError = True})
+            If Not p.WaitForExit(20000) Then p.Kill()
+        End Using
+    End Sub
+
+    ''' <summary>The program as its users start it opens Resistividad; Archivo > Salir ends it.</summary>
+    <Fact>
+    Public Sub StartOpensResistividadAndSalirEndsIt()
+        Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WindowsApplication1.exe")
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
+            Xdotool("search", "--sync", "--onlyvisible", "--name", "^Resistividad$")
+            Threading.Thread.Sleep(1000)
+            Assert.False(program.HasExited)
+            Xdotool("search", "--name", "^Resistividad$", "key", "--window", "%1", "alt+a")
+            Threading.Thread.Sleep(500)
+            Xdotool("key", "Up", "Return")
+            Assert.True(program.WaitForExit(10000))
+            Assert.Equal(0, program.ExitCode)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MenuOpensEveryWindow()
         Dim p As New pan
