@@ -49,4 +49,47 @@ Public Class PanTests
         Assert.True(opens(p.DipDipToolStripMenuItem, GetType(moddipdip)))
         Assert.False(p.Visible)
     End Sub
+
+    ''' <summary>Principal shows the principal window again; Resistividad creates one and hides the window.</summary>
+    <Fact>
+    Public Sub SiblingWindowsReturnToThePrincipalWindow()
+        Dim p As New pan
+        p.Show()
+        Dim anyPrincipal = Function() Application.OpenForms.OfType(Of pan)().Any(Function(x) x.Visible)
+
+        p.CargabilidadToolStripMenuItem.PerformClick()
+        Dim cargab = Opened(Of CargabForm)()
+        Assert.False(anyPrincipal())
+        cargab.Button2.PerformClick()
+        Assert.True(cargab.IsDisposed)
+        Assert.True(anyPrincipal())
+
+        p.DipDipToolStripMenuItem.PerformClick()
+        Dim dipdip = Opened(Of moddipdip)()
+        For Each x In Application.OpenForms.OfType(Of pan)().ToArray()
+            x.Hide()
+        Next
+        dipdip.Button7.PerformClick()
+        Assert.True(dipdip.IsDisposed)
+        Assert.True(anyPrincipal())
+
+        p.Show()
+        p.CargabilidadToolStripMenuItem.PerformClick()
+        cargab = Opened(Of CargabForm)()
+        cargab.CargabilidadToolStripMenuItem.PerformClick()
+        Assert.False(cargab.Visible)
+        Assert.NotSame(p, Opened(Of pan)())
+        Assert.True(Opened(Of pan)().Visible)
+
+        Opened(Of pan)().DipDipToolStripMenuItem.PerformClick()
+        dipdip = Opened(Of moddipdip)()
+        dipdip.ResistividadToolStripMenuItem.PerformClick()
+        Assert.False(dipdip.Visible)
+        Assert.True(Opened(Of pan)().Visible)
+        Opened(Of pan)().DipDipToolStripMenuItem.PerformClick()
+        dipdip = Opened(Of moddipdip)()
+        dipdip.CargaToolStripMenuItem.PerformClick()
+        Assert.False(dipdip.Visible)
+        Assert.True(Opened(Of CargabForm)().Visible)
+    End Sub
 End Class
