@@ -14,12 +14,12 @@ Public Class PanTests
     Public Sub StartOpensResistividadAndSalirEndsIt()
         Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WindowsApplication1.exe")
         Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
-            Xdotool("search", "--sync", "--onlyvisible", "--name", "^Resistividad$")
+            Dim principal = {"search", "--sync", "--onlyvisible", "--pid", CStr(program.Id), "--name", "^Resistividad$"}
+            Xdotool(principal)
             Threading.Thread.Sleep(1000)
             Assert.False(program.HasExited)
-            Xdotool("search", "--name", "^Resistividad$", "key", "--window", "%1", "alt+a")
-            Threading.Thread.Sleep(500)
-            Xdotool("key", "Up", "Return")
+            ' Archivo, then its last item, Salir.
+            Xdotool(principal.Concat({"mousemove", "--window", "%1", "40", "12", "click", "1", "sleep", "1", "key", "Up", "Return"}).ToArray())
             Assert.True(program.WaitForExit(10000))
             Assert.Equal(0, program.ExitCode)
         End Using

@@ -112,6 +112,7 @@ Public MustInherit Class UiTest
         For Each f In Application.OpenForms.Cast(Of Form).ToArray()
             f.Dispose()
         Next
+        Application.DoEvents()
         IO.Directory.Delete(Dir, True)
     End Sub
 End Class
