@@ -15,13 +15,17 @@ Public Class PanTests
         Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WindowsApplication1.exe")
         Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
             Dim principal = {"search", "--sync", "--onlyvisible", "--pid", CStr(program.Id), "--name", "^Resistividad$"}
-            Xdotool(principal)
-            Threading.Thread.Sleep(1000)
-            Assert.False(program.HasExited)
-            ' Archivo, then its last item, Salir.
-            Xdotool(principal.Concat({"mousemove", "--window", "%1", "40", "12", "click", "1", "sleep", "1", "key", "Up", "Return"}).ToArray())
-            Assert.True(program.WaitForExit(10000))
-            Assert.Equal(0, program.ExitCode)
+            Try
+                Xdotool(principal)
+                Threading.Thread.Sleep(1000)
+                Assert.False(program.HasExited)
+                ' Archivo, then its last item, Salir.
+                Xdotool(principal.Concat({"mousemove", "--window", "%1", "40", "12", "click", "1", "sleep", "1", "key", "Up", "Return"}).ToArray())
+                Assert.True(program.WaitForExit(10000))
+                Assert.Equal(0, program.ExitCode)
+            Finally
+                If Not program.HasExited Then program.Kill()
+            End Try
         End Using
     End Sub
 
