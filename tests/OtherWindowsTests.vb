@@ -19,10 +19,12 @@ Public Class OtherWindowsTests
     Public Sub HelpWindowsShowADockedBrowser()
         Dim p As New pan
         p.Show()
-        For Each item In {p.ManualToolStripMenuItem, p.AcercaDeToolStripMenuItem, p.AsistenteSHibToolStripMenuItem, p.AsistenteDipDipToolStripMenuItem, p.AcercaDeToolStripMenuItem1}
-            item.PerformClick()
-            Dim browser = Assert.Single(Opened(Of Form)().Controls.OfType(Of WebBrowser)())
-            Assert.Equal(DockStyle.Fill, browser.Dock)
+        For Each help In {(p.ManualToolStripMenuItem, GetType(WAyuda)), (p.AcercaDeToolStripMenuItem, GetType(WSEV)),
+                          (p.AsistenteSHibToolStripMenuItem, GetType(WSH)), (p.AsistenteDipDipToolStripMenuItem, GetType(WDD)), (p.AcercaDeToolStripMenuItem1, GetType(WADE))}
+            help.Item1.PerformClick()
+            Dim window = Opened(Of Form)()
+            Assert.IsType(help.Item2, window)
+            Assert.Equal(DockStyle.Fill, Assert.Single(window.Controls.OfType(Of WebBrowser)()).Dock)
         Next
     End Sub
 
