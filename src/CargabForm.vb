@@ -155,7 +155,7 @@ Friend Class CargabForm
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        _openFileDialog.ShowDialog()
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If _openFileDialog.FileName = "" Then
 
         Else
@@ -164,7 +164,7 @@ Friend Class CargabForm
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        _openFileDialog.ShowDialog()
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If _openFileDialog.FileName = "" Then
 
@@ -401,7 +401,7 @@ err_Renamed:
         Dim graphic As Graphics
         graphic = area3.CreateGraphics
         Dim hhi(288) As String
-        _openFileDialog.ShowDialog()
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then GoTo SaleL222
         If _openFileDialog.FileName = "" Then
             GoTo SaleL222
         End If
@@ -665,7 +665,7 @@ SaleL222:
             gun2 = "Wenner"
         End If
 
-        _saveFileDialog.ShowDialog()
+        If _saveFileDialog.ShowDialog() <> DialogResult.OK Then GoTo saleN23
         If _saveFileDialog.FileName = "" Then
             GoTo saleN23
         End If

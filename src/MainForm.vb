@@ -21,7 +21,7 @@ Class MainForm
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error GoTo e
-        dialogoabrir.ShowDialog()
+        If dialogoabrir.ShowDialog() <> DialogResult.OK Then Exit Sub
         If dialogoabrir.FileName <> "" Then
             ' File number 1 is shared with the save handler, so it must be closed before either
             ' handler opens it again.
@@ -44,7 +44,7 @@ e:
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        DialogoGuardar.ShowDialog()
+        If DialogoGuardar.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If DialogoGuardar.FileName = "" Then
             Exit Sub

@@ -22,6 +22,7 @@ Public Class SevReportForm
         ' Execution also reaches label 888 on success; Err.Number is 0 then, so the message and
         ' close run only after a failure.
         On Error GoTo 888
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
         ProjectBox.Text = ""
         SevBox.Text = ""
         norte.Text = ""
@@ -47,7 +48,6 @@ Public Class SevReportForm
 
         Dim baddr(0 To 33), bbb(0 To 33) As Single
 
-        muacy2.ShowDialog()
         If muacy2.FileName = "" Then Exit Sub
         FileOpen(1, muacy2.FileName, OpenMode.Input)
         origendatos.Text = muacy2.FileName
@@ -253,6 +253,7 @@ Public Class SevReportForm
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error GoTo 888
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
         ProjectBox.Text = ""
         SevBox.Text = ""
         norte.Text = ""
@@ -280,7 +281,6 @@ Public Class SevReportForm
 
         Dim colum1ca, comentarios As String
 
-        muacy2.ShowDialog()
         If muacy2.FileName = "" Then Exit Sub
         FileOpen(1, muacy2.FileName, OpenMode.Input)
         origendatos.Text = muacy2.FileName
@@ -502,7 +502,7 @@ Public Class SevReportForm
 
 
         ' The source file is already closed here, so cancelling the dialog leaves no file open.
-        muacy3.ShowDialog()
+        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
         If muacy3.FileName = "" Then Exit Sub
 
         FileOpen(2, muacy3.FileName, OpenMode.Output)

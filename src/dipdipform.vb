@@ -89,7 +89,7 @@ erraload:
         On Error GoTo err
         Dim Value As String
 
-        muacy2.ShowDialog()
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If muacy2.FileName = "" Then
             Exit Sub
@@ -123,7 +123,7 @@ err:
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo err
 
-        muacy3.ShowDialog()
+        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If muacy3.FileName = "" Then
             Exit Sub
@@ -158,7 +158,7 @@ err:
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         On Error GoTo err
 
-        muacy3.ShowDialog()
+        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If muacy3.FileName = "" Then
             Exit Sub
@@ -204,7 +204,7 @@ err:
         On Error GoTo err
         Dim Value As String
 
-        muacy2.ShowDialog()
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If muacy2.FileName = "" Then
             Exit Sub

@@ -22,8 +22,9 @@ Public Class infcarg
         Dim lin1, lin2, lin3, lin4, lin5, lin6, lin7, lin8 As String
 
         On Error GoTo sal1
-        ' Cleared before the dialog so fields from an earlier report do not stay on screen with a
-        ' new file.
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' Cleared once a file is chosen so fields from an earlier report do not stay on screen with
+        ' a new file.
         ProjectTextBox.Text = ""
         SoundingTextBox.Text = ""
         norte.Text = ""
@@ -35,7 +36,6 @@ Public Class infcarg
         Dim datos(288) As String
 
         '*** Cargar informe Medcalcxx2 ***
-        muacy2.ShowDialog()
         If muacy2.FileName <> "" Then
             FileOpen(1, muacy2.FileName, OpenMode.Input, OpenAccess.Default)
             origendatos.Text = muacy2.FileName
@@ -195,6 +195,7 @@ sal1:
         Dim lin1, lin2, lin3, lin4, lin5, lin6, lin7, lin8 As String
 
         On Error GoTo sal1
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
         ProjectTextBox.Text = ""
         SoundingTextBox.Text = ""
         norte.Text = ""
@@ -206,7 +207,6 @@ sal1:
         Dim datos(296) As String
 
         '*** Cargar informe Medcalcxx2 ***
-        muacy2.ShowDialog()
         If muacy2.FileName <> "" Then
             FileOpen(1, muacy2.FileName, OpenMode.Input, OpenAccess.Default)
             origendatos.Text = muacy2.FileName
@@ -398,7 +398,7 @@ sal1:
         datos(295) = "*"
         datos(296) = "*"
 
-        muacy3.ShowDialog()
+        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
         If muacy3.FileName <> "" Then
             FileOpen(2, muacy3.FileName, OpenMode.Output, OpenAccess.Default)
             ' Writes 37 groups of eight, which is the 296-value report layout that Button2 reads

@@ -8,7 +8,7 @@ Public Class leer
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo errores
-        romi.ShowDialog()
+        If romi.ShowDialog() <> DialogResult.OK Then Exit Sub
         If romi.FileName = "" Then Exit Sub
 
         FileOpen(1, romi.FileName, OpenMode.Input)

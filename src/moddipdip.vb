@@ -81,8 +81,8 @@ Public Class moddipdip
         Dim ali4 As Graphics
         Dim ali6 As Graphics
         Dim br As SolidBrush
-        muacy2.ShowDialog()
-        ' An empty name means the dialog was cancelled.
+        ' A cancelled dialog keeps the name chosen before, so its result is checked first.
+        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
         If muacy2.FileName = "" Then Exit Sub
 
         Dim y, ch, ch2, ch3 As String
@@ -321,8 +321,8 @@ errw:
     ''' </summary>
     Private Sub GuardarModeloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarModeloToolStripMenuItem.Click
         On Error GoTo err1
-        muacy3.ShowDialog()
-        ' An empty name means the dialog was cancelled.
+        ' A cancelled dialog keeps the name chosen before, so its result is checked first.
+        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
         If muacy3.FileName = "" Then Exit Sub
 
         FileOpen(1, muacy3.FileName, OpenMode.Output)

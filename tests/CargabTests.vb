@@ -110,6 +110,11 @@ Public Class CargabTests
         Form._modelNameBox.Text = ""
         Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form._openFileDialog, saved)
         AssertModel()
+
+        ' A cancelled save leaves the earlier file alone.
+        IO.File.WriteAllText(saved, "x")
+        Assert.Empty(Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form._saveFileDialog))
+        Assert.Equal("x", IO.File.ReadAllText(saved))
     End Sub
 
     <Fact>

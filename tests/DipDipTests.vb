@@ -81,6 +81,8 @@ Public Class DipDipTests
         Form.CommentsBox.Text = "uno, dos"
         Dim saved = PathOf("copia.txt")
         Assert.Equal({"Modelo guardado exitosamente"}, Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form.muacy3, saved))
+        Form.CommentsBox.Text = "tres"
+        Assert.Empty(Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form.muacy3))
 
         Principal.Show()
         Principal.DipDipToolStripMenuItem.PerformClick()
@@ -134,10 +136,16 @@ Public Class DipDipTests
             dataSet.Clear.PerformClick()
             Assert.All(boxes.Take(33), Sub(b) Assert.Equal("", b.Text))
             Assert.Equal("", dataSet.PathBox.Text)
+            ' A cancelled save does not write the cleared set over the file.
+            Assert.Empty(Run(Sub() dataSet.Save.PerformClick(), f.muacy3))
 
             Assert.Empty(Run(Sub() dataSet.Load.PerformClick(), f.muacy2, file))
             Assert.Equal(Enumerable.Range(0, 33).Select(Function(i) CStr(i * 3)), boxes.Take(33).Select(Function(b) b.Text))
             Assert.Equal(file, dataSet.PathBox.Text)
+            ' A cancelled load keeps what was typed since.
+            boxes(0).Text = "x"
+            Assert.Empty(Run(Sub() dataSet.Load.PerformClick(), f.muacy2))
+            Assert.Equal("x", boxes(0).Text)
 
             Assert.Single(Run(Sub() dataSet.Load.PerformClick(), f.muacy2, DataFile("corto.txt", {1, 2})))
         Next

@@ -24,6 +24,12 @@ Public Class FileFormsTests
         Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f.DialogoGuardar, target))
         Assert.Equal({"12", "13"}, IO.File.ReadAllLines(target))
         Assert.Equal(target, f.cuadro.Text)
+        ' A cancelled save keeps the file, and a cancelled open keeps the edits.
+        f.area.Text = "14"
+        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f.DialogoGuardar))
+        Assert.Equal({"12", "13"}, IO.File.ReadAllLines(target))
+        Run(Sub() f.Button2.PerformClick(), f.dialogoabrir)
+        Assert.Equal("14", f.area.Text)
 
         f.etiq.Text = "x"
         f.Button1.PerformClick()

@@ -34,6 +34,10 @@ Public Class ReportTests
         Dim report = PathOf("informe.txt")
         Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f.muacy3, report))
         Assert.Equal(37, IO.File.ReadAllLines(report).Length)
+        Dim written = IO.File.ReadAllText(report)
+        f.CommentsTextBox.Text = "otro"
+        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f.muacy3))
+        Assert.Equal(written, IO.File.ReadAllText(report))
 
         f.Button4.PerformClick()
         f = OpenInfcarg()
@@ -95,6 +99,10 @@ Public Class ReportTests
         f.CommentsBox.Text = "gravas, secas"
         Dim report = PathOf("informe.txt")
         Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f.muacy3, report))
+        Dim written = IO.File.ReadAllText(report)
+        f.CommentsBox.Text = "otro"
+        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f.muacy3))
+        Assert.Equal(written, IO.File.ReadAllText(report))
 
         f.Button4.PerformClick()
         f = OpenSev()

@@ -23,11 +23,12 @@ Public MustInherit Class UiTest
 
     ''' <summary>
     ''' Runs act and returns the texts of the message boxes it showed. Each time act shows dialog,
-    ''' it is accepted with the next of files.
+    ''' it is accepted with the next of files; once they are used up, it is cancelled.
     ''' </summary>
     Protected Function Run(act As Action, dialog As FileDialog, ParamArray files() As String) As List(Of String)
         Dim messages As New List(Of String)
         Dim queue As New Queue(Of String)(files)
+        Dim unanswered = files.Length
         Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
         If queue.Count > 0 Then dialog.FileName = queue.Dequeue()
         Dim t As New Timer With {.Interval = 50}
@@ -38,7 +39,8 @@ Public MustInherit Class UiTest
                         messages.Add(CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
                         f.Close()
                     ElseIf f.GetType().Name = "DialogForm" Then
-                        GetType(FileDialog).GetMethod("OnClickOpenSaveButton", flags).Invoke(dialog, {Nothing, EventArgs.Empty})
+                        GetType(FileDialog).GetMethod(If(unanswered > 0, "OnClickOpenSaveButton", "OnClickCancelButton"), flags).Invoke(dialog, {Nothing, EventArgs.Empty})
+                        unanswered -= 1
                         If queue.Count > 0 Then dialog.FileName = queue.Dequeue()
                     End If
                 Next
