@@ -669,6 +669,12 @@ SaleL222:
         If _saveFileDialog.FileName = "" Then
             GoTo saleN23
         End If
+        ' The calculated columns are converted before the file is opened, so empty calculated text
+        ' raises its error here and an existing file is left as it was.
+        Dim calc As Single
+        For ff = 0 To 32
+            calc = CSng(dana(ff).Text) + CSng(idana(ff).Text)
+        Next ff
         ' The file written here has 36 rows: model name and array type, column names, 33 data
         ' rows, then paths and confidences. Each row has 8 fields, which is the layout
         ' CargarModelo reads back.
@@ -679,8 +685,7 @@ SaleL222:
 
         WriteLine(1, "AB/2", "Rho Med", "Rho Calc", "IP Med", "IP Calc", "h", "Rho", "Carg")
         ' Only the first two data rows carry the layer fields; the remaining rows write "*". The
-        ' calculated columns go through CSng, so empty calculated text raises an error and leaves
-        ' a partly written file.
+        ' calculated columns go through CSng, which they passed above.
         WriteLine(1, ya2(1), vl2(0).Text, CSng(dana(0).Text), ivl2(0).Text, CSng(idana(0).Text), _ipLayer1Box.Text, _rhoLayer1Box.Text, _ipMeasure1Box.Text)
         WriteLine(1, ya2(2), vl2(1).Text, CSng(dana(1).Text), ivl2(1).Text, CSng(idana(1).Text), _ipLayer2Box.Text, _rhoLayer2Box.Text, _ipMeasure2Box.Text)
         For i = 3 To 33

@@ -118,10 +118,13 @@ Public Class CargabTests
     End Sub
 
     <Fact>
-    Public Sub GuardarModeloWithoutCalculatedSeriesReportsTheConversion()
-        Dim messages = Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form._saveFileDialog, PathOf("modelo.txt"))
+    Public Sub GuardarModeloWithoutCalculatedSeriesReportsTheConversionAndKeepsTheFile()
+        Dim target = PathOf("modelo.txt")
+        Dim messages = Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form._saveFileDialog, target)
         Assert.Single(messages)
         Assert.Contains("Single", messages(0))
+        ' No part of the model is written.
+        Assert.False(IO.File.Exists(target))
     End Sub
 
     <Fact>
