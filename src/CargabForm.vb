@@ -189,7 +189,7 @@ Friend Class CargabForm
             graphic = area3.CreateGraphics
             graphic.Clear(Color.White)
 
-            Dim forma As New Pen(Color.Black, ((Me.Width = 2)))
+            Dim forma As New Pen(Color.Black, 2)
 
 
             graphic.DrawLine(forma, 0, 333, 267, 333)
@@ -261,7 +261,7 @@ Friend Class CargabForm
                 pos(i) = 333 - 67 * (löog10ADana(i))
             Next i
 
-            forma = New Pen(Color.Red, ((Me.Width = 2)))
+            forma = New Pen(Color.Red, 2)
             ' 32 segments join the 33 points.
             For i = 0 To 31
                 graphic.DrawLine(forma, ll(i), pos(i + 1), ll(i + 1), pos(i + 2))
@@ -357,7 +357,7 @@ err_Renamed:
 
             Dim forma As Pen
 
-            forma = New Pen(Color.Magenta, ((Me.Width = 2)))
+            forma = New Pen(Color.Magenta, 2)
             For i = 0 To 31
                 graphic.DrawLine(forma, ll(i), pos(i + 1), ll(i + 1), pos(i + 2))
             Next i
@@ -483,7 +483,7 @@ err_Renamed:
 
         graphic.Clear(Color.White)
 
-        Dim forma As New Pen(Color.Black, ((Me.Width = 2)))
+        Dim forma As New Pen(Color.Black, 2)
 
 
         graphic.DrawLine(forma, 0, 333, 267, 333)
@@ -555,11 +555,11 @@ err_Renamed:
 
         ' Red is measured and blue calculated resistivity on the left scale. Magenta and cyan
         ' below are measured and calculated chargeability on the right scale.
-        forma = New Pen(Color.Red, ((Me.Width = 2)))
+        forma = New Pen(Color.Red, 2)
         For f = 0 To 31
             graphic.DrawLine(forma, ll(f), pos(f + 1), ll(f + 1), pos(f + 2))
         Next
-        forma = New Pen(Color.Blue, ((Me.Width = 2)))
+        forma = New Pen(Color.Blue, 2)
         For f = 0 To 31
             graphic.DrawLine(forma, ll(f), posv(f + 1), ll(f + 1), posv(f + 2))
         Next
@@ -590,7 +590,7 @@ err_Renamed:
             pos3(f) = 266 - 67 * (löog10ADana(f))
         Next f
 
-        forma = New Pen(Color.Magenta, ((Me.Width = 2)))
+        forma = New Pen(Color.Magenta, 2)
         For f = 0 To 31
             graphic.DrawLine(forma, ll(f), pos3(f + 1), ll(f + 1), pos3(f + 2))
         Next
@@ -618,7 +618,7 @@ err_Renamed:
         For f = 1 To 33
             pos32(f) = 266 - 67 * (löog10ADana2(f))
         Next
-        forma = New Pen(Color.Cyan, ((Me.Width = 2)))
+        forma = New Pen(Color.Cyan, 2)
         For f = 0 To 31
             graphic.DrawLine(forma, ll(f), pos32(f + 1), ll(f + 1), pos32(f + 2))
         Next

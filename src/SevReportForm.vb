@@ -184,7 +184,7 @@ Public Class SevReportForm
         R = Me.grafores.CreateGraphics()
         R.Clear(Color.White)
 
-        azul = New Pen(Color.Black, Me.Width = 2)
+        azul = New Pen(Color.Black, 2)
         ' The grid lines are about 33 px apart. Each vertical step is one decade of the log scale
         ' below.
         R.DrawLine(azul, 0, 133, 167, 133)
@@ -223,14 +223,14 @@ Public Class SevReportForm
             ram(j) = 167 - 33 * logiux(j)
         Next
 
-        rojo = New Pen(Color.Red, Me.Width = 2)
+        rojo = New Pen(Color.Red, 2)
         ' logix and the y arrays are shifted by one, so x point j pairs with y index j+1. 32
         ' segments join the 33 points.
         For j = 0 To 31
             R.DrawLine(rojo, iu(j), baddr(j + 1), iu(j + 1), baddr(j + 2))
         Next
 
-        papo = New Pen(Color.Blue, Me.Width = 2)
+        papo = New Pen(Color.Blue, 2)
         For j = 0 To 31
             R.DrawLine(papo, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
         Next
@@ -407,7 +407,7 @@ Public Class SevReportForm
         R = Me.grafores.CreateGraphics()
         R.Clear(Color.White)
 
-        azul = New Pen(Color.Black, Me.Width = 2)
+        azul = New Pen(Color.Black, 2)
         R.DrawLine(azul, 0, 133, 167, 133)
         R.DrawLine(azul, 0, 33, 167, 33)
         R.DrawLine(azul, 0, 67, 167, 67)
@@ -438,12 +438,12 @@ Public Class SevReportForm
             ram(j) = 167 - 33 * logiux(j)
         Next
 
-        rojo = New Pen(Color.Red, Me.Width = 2)
+        rojo = New Pen(Color.Red, 2)
         For j = 0 To 31
             R.DrawLine(rojo, iu(j), baddr(j + 1), iu(j + 1), baddr(j + 2))
         Next
 
-        papo = New Pen(Color.Blue, Me.Width = 2)
+        papo = New Pen(Color.Blue, 2)
         For j = 0 To 31
             R.DrawLine(papo, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
         Next

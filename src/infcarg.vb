@@ -80,7 +80,7 @@ Public Class infcarg
             ctapiza = grafores.CreateGraphics
             ctapiza.Clear(Color.White)
 
-            Dim lapizgrafo As New System.Drawing.Pen(Color.Black, Width = 2)
+            Dim lapizgrafo As New System.Drawing.Pen(Color.Black, 2)
             ctapiza.DrawLine(lapizgrafo, 0, 133, 167, 133)
             ctapiza.DrawLine(lapizgrafo, 0, 33, 167, 33)
             ' Grid lines every 33 pixels, one per decade on both axes.
@@ -128,11 +128,11 @@ Public Class infcarg
                 alogaux(f) = 167 - 33 * ames(f)
                 ames0(f) = 167 - 33 * alo0(f)
             Next f
-            lapizgrafo = New System.Drawing.Pen(Color.Red, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Red, 2)
             For f = 0 To 31
                 ctapiza.DrawLine(lapizgrafo, escala(f), alogaux(f + 1), escala(f + 1), alogaux(f + 2))
             Next f
-            lapizgrafo = New System.Drawing.Pen(Color.Blue, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Blue, 2)
             For f = 0 To 31
                 ctapiza.DrawLine(lapizgrafo, escala(f), ames0(f + 1), escala(f + 1), ames0(f + 2))
             Next f
@@ -141,7 +141,7 @@ Public Class infcarg
             ctapizaip = grafoip.CreateGraphics
             ctapizaip.Clear(Color.White)
 
-            lapizgrafo = New System.Drawing.Pen(Color.Black, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Black, 2)
             ctapizaip.DrawLine(lapizgrafo, 0, 133, 167, 133)
             ctapizaip.DrawLine(lapizgrafo, 0, 33, 167, 33)
             ctapizaip.DrawLine(lapizgrafo, 0, 67, 167, 67)
@@ -167,12 +167,12 @@ Public Class infcarg
                 alogaux(f) = 133 - 33 * ames(f)
                 ames0(f) = 133 - 33 * alo0(f)
             Next f
-            lapizgrafo = New System.Drawing.Pen(Color.Red, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Red, 2)
             For f = 0 To 31
                 ctapizaip.DrawLine(lapizgrafo, escala(f), alogaux(f + 1), escala(f + 1), alogaux(f + 2))
             Next f
 
-            lapizgrafo = New System.Drawing.Pen(Color.Blue, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Blue, 2)
             For f = 0 To 31
                 ctapizaip.DrawLine(lapizgrafo, escala(f), ames0(f + 1), escala(f + 1), ames0(f + 2))
             Next f
@@ -256,7 +256,7 @@ sal1:
             ctapiza = grafores.CreateGraphics
             ctapiza.Clear(Color.White)
 
-            Dim lapizgrafo As New System.Drawing.Pen(Color.Black, Width = 2)
+            Dim lapizgrafo As New System.Drawing.Pen(Color.Black, 2)
             ctapiza.DrawLine(lapizgrafo, 0, 133, 167, 133)
             ctapiza.DrawLine(lapizgrafo, 0, 33, 167, 33)
             ctapiza.DrawLine(lapizgrafo, 0, 67, 167, 67)
@@ -291,11 +291,11 @@ sal1:
                 alogaux(f) = 167 - 33 * ames(f)
                 ames0(f) = 167 - 33 * alo0(f)
             Next f
-            lapizgrafo = New System.Drawing.Pen(Color.Red, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Red, 2)
             For f = 0 To 31
                 ctapiza.DrawLine(lapizgrafo, escala(f), alogaux(f + 1), escala(f + 1), alogaux(f + 2))
             Next f
-            lapizgrafo = New System.Drawing.Pen(Color.Blue, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Blue, 2)
             For f = 0 To 31
                 ctapiza.DrawLine(lapizgrafo, escala(f), ames0(f + 1), escala(f + 1), ames0(f + 2))
             Next f
@@ -304,7 +304,7 @@ sal1:
             ctapizaip = grafoip.CreateGraphics
             ctapizaip.Clear(Color.White)
 
-            lapizgrafo = New System.Drawing.Pen(Color.Black, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Black, 2)
             ctapizaip.DrawLine(lapizgrafo, 0, 133, 167, 133)
             ctapizaip.DrawLine(lapizgrafo, 0, 33, 167, 33)
             ctapizaip.DrawLine(lapizgrafo, 0, 67, 167, 67)
@@ -328,12 +328,12 @@ sal1:
                 alogaux(f) = 133 - 33 * ames(f)
                 ames0(f) = 133 - 33 * alo0(f)
             Next f
-            lapizgrafo = New System.Drawing.Pen(Color.Red, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Red, 2)
             For f = 0 To 31
                 ctapizaip.DrawLine(lapizgrafo, escala(f), alogaux(f + 1), escala(f + 1), alogaux(f + 2))
             Next f
 
-            lapizgrafo = New System.Drawing.Pen(Color.Blue, Width = 2)
+            lapizgrafo = New System.Drawing.Pen(Color.Blue, 2)
             For f = 0 To 31
                 ctapizaip.DrawLine(lapizgrafo, escala(f), ames0(f + 1), escala(f + 1), ames0(f + 2))
             Next f
