@@ -278,6 +278,7 @@ Friend Class CargabForm
             _rhoLayer1Box.Text = ""
             _rhoLayer2Box.Text = ""
             _ipLayer1Box.Text = ""
+            _ipLayer2Box.Text = ""
             conf2.Text = ""
 
             ' Each of the two temporary files is reset to hold a single "0".
