@@ -170,6 +170,7 @@ Public Class SevReportForm
         panel1.FillRectangle(Brushes.Indigo, New Rectangle(0, hedepe(10), 108, dduao(10)))
         panel1.FillRectangle(Brushes.Green, New Rectangle(0, hedepe(11), 108, dduao(11)))
         panel1.FillRectangle(Brushes.Red, New Rectangle(0, hedepe(12), 108, dduao(12)))
+        panel1.FillRectangle(Brushes.Olive, New Rectangle(0, hedepe(13), 108, dduao(13)))
         ' This block spans 519 to 559, the full remaining height of corteres.
         panel1.FillRectangle(Brushes.Gray, New Rectangle(0, 519, 108, 40))
 
@@ -397,6 +398,7 @@ Public Class SevReportForm
         panel1.FillRectangle(Brushes.Indigo, New Rectangle(0, hedepe(10), 108, dduao(10)))
         panel1.FillRectangle(Brushes.Green, New Rectangle(0, hedepe(11), 108, dduao(11)))
         panel1.FillRectangle(Brushes.Red, New Rectangle(0, hedepe(12), 108, dduao(12)))
+        panel1.FillRectangle(Brushes.Olive, New Rectangle(0, hedepe(13), 108, dduao(13)))
         panel1.FillRectangle(Brushes.Gray, New Rectangle(0, 519, 108, 40))
 
         panel1.DrawString("Superficie: z=0", New System.Drawing.Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular), (New System.Drawing.SolidBrush(Color.Black)), 10, 8)
