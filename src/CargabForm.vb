@@ -146,6 +146,7 @@ Friend Class CargabForm
         Dim graphic As Graphics
         graphic = area3.CreateGraphics
         graphic.Clear(Color.White)
+        graphic.Dispose()
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
@@ -266,6 +267,7 @@ Friend Class CargabForm
             For i = 0 To 31
                 graphic.DrawLine(forma, ll(i), pos(i + 1), ll(i + 1), pos(i + 2))
             Next i
+            graphic.Dispose()
 
             ' The raw readings are kept in the hidden vl2 boxes so that saving a model and
             ' reloading it can reach them.
@@ -362,6 +364,7 @@ err_Renamed:
             For i = 0 To 31
                 graphic.DrawLine(forma, ll(i), pos(i + 1), ll(i + 1), pos(i + 2))
             Next i
+            graphic.Dispose()
 
             For i = 0 To 32
                 ivl2(i).Text = pos2(i + 1)
@@ -635,6 +638,7 @@ errhandle222:
         FileClose(1)
 
 SaleL222:
+        graphic.Dispose()
 888:
     End Sub
 

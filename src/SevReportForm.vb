@@ -235,6 +235,8 @@ Public Class SevReportForm
         For j = 0 To 31
             R.DrawLine(papo, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
         Next
+        panel1.Dispose()
+        R.Dispose()
 
         '-------
 888:    If Err.Number <> 0 Then
@@ -449,6 +451,8 @@ Public Class SevReportForm
         For j = 0 To 31
             R.DrawLine(papo, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
         Next
+        panel1.Dispose()
+        R.Dispose()
 
         '-------
 888:    If Err.Number <> 0 Then

@@ -6,6 +6,8 @@ Public Class xborrar
         Dim pl As New Pen(Color.Magenta, 2)
         ' Coordinates are pixels within DrawingArea, measured from its top-left corner.
         g.DrawLine(pl, 0, 100, 150, 110)
+        pl.Dispose()
+        g.Dispose()
 
     End Sub
 End Class

@@ -176,6 +176,8 @@ Public Class infcarg
             For f = 0 To 31
                 ctapizaip.DrawLine(lapizgrafo, escala(f), ames0(f + 1), escala(f + 1), ames0(f + 2))
             Next f
+            ctapiza.Dispose()
+            ctapizaip.Dispose()
 
 sal1:
             ' Reached both after an error and after a normal load, and Err.Number tells the two
@@ -337,6 +339,8 @@ sal1:
             For f = 0 To 31
                 ctapizaip.DrawLine(lapizgrafo, escala(f), ames0(f + 1), escala(f + 1), ames0(f + 2))
             Next f
+            ctapiza.Dispose()
+            ctapizaip.Dispose()
 
 sal1:
 

@@ -216,6 +216,8 @@ Public Class moddipdip
         ' Very dark blue at alpha 200. This brush marks the highest resistivity bin and the lowest
         ' chargeability bin.
         br = New SolidBrush(Color.FromArgb(200, 0, 0, 50))    'Color de relleno
+        ' One font serves the values of both areas.
+        Dim letra As New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular)
 
         'DIBUJANDO Y ESCRIBIENDO SELECTIVAMENTE EN CADA COORDENADA DEL ARREGLO
 
@@ -236,7 +238,7 @@ Public Class moddipdip
             If ax >= Fix(CDbl(ResistivityMinBox.Text) + (6 * ip)) Then h1.FillEllipse(br, New Rectangle(a1(itxx) - 2, yaxis(itxx) - 2, 22, 22))
             ' The value is drawn at the point's corner. The circle is offset 2 px up and left of
             ' it so the number sits inside.
-            h1.DrawString(ax, New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular), New SolidBrush(Color.Black), a1(itxx), yaxis(itxx))
+            h1.DrawString(ax, letra, Brushes.Black, a1(itxx), yaxis(itxx))
 
         Next
 
@@ -276,7 +278,7 @@ Public Class moddipdip
             If ax >= Fix(CDbl(cargmin.Text) + (4 * ip2)) And ax < Fix(CDbl(cargmin.Text) + (5 * ip2)) Then h2.FillEllipse(Brushes.Orange, New Rectangle(a2(itxx) - 2, yaxis(itxx) - 2, 22, 22))
             If ax >= Fix(CDbl(cargmin.Text) + (5 * ip2)) And ax < Fix(CDbl(cargmin.Text) + (6 * ip2)) Then h2.FillEllipse(Brushes.Red, New Rectangle(a2(itxx) - 2, yaxis(itxx) - 2, 22, 22))
             If ax >= Fix(CDbl(cargmin.Text) + (6 * ip2)) Then h2.FillEllipse(Brushes.DarkRed, New Rectangle(a2(itxx) - 2, yaxis(itxx) - 2, 22, 22))
-            h2.DrawString(ax, New Font(FontFamily.GenericSansSerif, 10, FontStyle.Regular), New SolidBrush(Color.Black), a2(itxx), yaxis(itxx))
+            h2.DrawString(ax, letra, Brushes.Black, a2(itxx), yaxis(itxx))
         Next
         ali1.FillRectangle(br, New Rectangle(5, 115, 30, 15))
         ali1.FillRectangle(Brushes.DarkBlue, New Rectangle(5, 100, 30, 15))
@@ -293,6 +295,11 @@ Public Class moddipdip
             ali1.DrawString(tabla2(7 - itxxin), New Font(FontFamily.GenericSansSerif, 9, FontStyle.Regular), New SolidBrush(Color.Black), 40, 10 + (15 * itxxin))
         Next
 
+        letra.Dispose()
+        h1.Dispose()
+        h2.Dispose()
+        ali1.Dispose()
+        ali2.Dispose()
         ' Exit Sub keeps the normal path from running into the error handler.
         Exit Sub
         Dim fr As String
