@@ -66,8 +66,8 @@ Partial Class CargabForm
         Me.conf2 = New System.Windows.Forms.TextBox
         Me.Label5 = New System.Windows.Forms.Label
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
-        Me._ipLayer2Box = New System.Windows.Forms.TextBox
-        Me._ipLayer1Box = New System.Windows.Forms.TextBox
+        Me._thicknessLayer2Box = New System.Windows.Forms.TextBox
+        Me._thicknessLayer1Box = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
         Me._rhoLayer2Box = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
@@ -75,13 +75,13 @@ Partial Class CargabForm
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.wenn2 = New System.Windows.Forms.RadioButton
+        Me._wennerRadio = New System.Windows.Forms.RadioButton
         Me._schlumbergerRadio = New System.Windows.Forms.RadioButton
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.conf3 = New System.Windows.Forms.TextBox
         Me.Label9 = New System.Windows.Forms.Label
-        Me._ipMeasure2Box = New System.Windows.Forms.TextBox
-        Me._ipMeasure1Box = New System.Windows.Forms.TextBox
+        Me._ipLayer2Box = New System.Windows.Forms.TextBox
+        Me._ipLayer1Box = New System.Windows.Forms.TextBox
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label6 = New System.Windows.Forms.Label
@@ -409,8 +409,8 @@ Partial Class CargabForm
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me._ipLayer2Box)
-        Me.GroupBox3.Controls.Add(Me._ipLayer1Box)
+        Me.GroupBox3.Controls.Add(Me._thicknessLayer2Box)
+        Me.GroupBox3.Controls.Add(Me._thicknessLayer1Box)
         Me.GroupBox3.Controls.Add(Me.Label4)
         Me.GroupBox3.Controls.Add(Me._rhoLayer2Box)
         Me.GroupBox3.Controls.Add(Me.Label3)
@@ -424,23 +424,23 @@ Partial Class CargabForm
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Modelo de Rho"
         '
-        '_ipLayer2Box
+        '_thicknessLayer2Box
         '
-        Me._ipLayer2Box.Enabled = False
-        Me._ipLayer2Box.Location = New System.Drawing.Point(89, 55)
-        Me._ipLayer2Box.Name = "_ipLayer2Box"
-        Me._ipLayer2Box.Size = New System.Drawing.Size(57, 20)
-        Me._ipLayer2Box.TabIndex = 7
-        Me._ipLayer2Box.Text = "Infinito"
-        Me._ipLayer2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me._thicknessLayer2Box.Enabled = False
+        Me._thicknessLayer2Box.Location = New System.Drawing.Point(89, 55)
+        Me._thicknessLayer2Box.Name = "_thicknessLayer2Box"
+        Me._thicknessLayer2Box.Size = New System.Drawing.Size(57, 20)
+        Me._thicknessLayer2Box.TabIndex = 7
+        Me._thicknessLayer2Box.Text = "Infinito"
+        Me._thicknessLayer2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        '_ipLayer1Box
+        '_thicknessLayer1Box
         '
-        Me._ipLayer1Box.Location = New System.Drawing.Point(89, 32)
-        Me._ipLayer1Box.Name = "_ipLayer1Box"
-        Me._ipLayer1Box.Size = New System.Drawing.Size(57, 20)
-        Me._ipLayer1Box.TabIndex = 6
-        Me._ipLayer1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me._thicknessLayer1Box.Location = New System.Drawing.Point(89, 32)
+        Me._thicknessLayer1Box.Name = "_thicknessLayer1Box"
+        Me._thicknessLayer1Box.Size = New System.Drawing.Size(57, 20)
+        Me._thicknessLayer1Box.TabIndex = 6
+        Me._thicknessLayer1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label4
         '
@@ -496,7 +496,7 @@ Partial Class CargabForm
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.wenn2)
+        Me.GroupBox2.Controls.Add(Me._wennerRadio)
         Me.GroupBox2.Controls.Add(Me._schlumbergerRadio)
         Me.GroupBox2.Location = New System.Drawing.Point(10, 26)
         Me.GroupBox2.Name = "GroupBox2"
@@ -505,16 +505,16 @@ Partial Class CargabForm
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Modalidad"
         '
-        'wenn2
+        '_wennerRadio
         '
-        Me.wenn2.AutoSize = True
-        Me.wenn2.Location = New System.Drawing.Point(7, 43)
-        Me.wenn2.Name = "wenn2"
-        Me.wenn2.Size = New System.Drawing.Size(63, 17)
-        Me.wenn2.TabIndex = 1
-        Me.wenn2.TabStop = True
-        Me.wenn2.Text = "Wenner"
-        Me.wenn2.UseVisualStyleBackColor = True
+        Me._wennerRadio.AutoSize = True
+        Me._wennerRadio.Location = New System.Drawing.Point(7, 43)
+        Me._wennerRadio.Name = "_wennerRadio"
+        Me._wennerRadio.Size = New System.Drawing.Size(63, 17)
+        Me._wennerRadio.TabIndex = 1
+        Me._wennerRadio.TabStop = True
+        Me._wennerRadio.Text = "Wenner"
+        Me._wennerRadio.UseVisualStyleBackColor = True
         '
         '_schlumbergerRadio
         '
@@ -532,8 +532,8 @@ Partial Class CargabForm
         '
         Me.GroupBox4.Controls.Add(Me.conf3)
         Me.GroupBox4.Controls.Add(Me.Label9)
-        Me.GroupBox4.Controls.Add(Me._ipMeasure2Box)
-        Me.GroupBox4.Controls.Add(Me._ipMeasure1Box)
+        Me.GroupBox4.Controls.Add(Me._ipLayer2Box)
+        Me.GroupBox4.Controls.Add(Me._ipLayer1Box)
         Me.GroupBox4.Controls.Add(Me.Label8)
         Me.GroupBox4.Controls.Add(Me.Label7)
         Me.GroupBox4.Controls.Add(Me.Label6)
@@ -562,21 +562,21 @@ Partial Class CargabForm
         Me.Label9.TabIndex = 5
         Me.Label9.Text = "2"
         '
-        '_ipMeasure2Box
+        '_ipLayer2Box
         '
-        Me._ipMeasure2Box.Location = New System.Drawing.Point(29, 63)
-        Me._ipMeasure2Box.Name = "_ipMeasure2Box"
-        Me._ipMeasure2Box.Size = New System.Drawing.Size(57, 20)
-        Me._ipMeasure2Box.TabIndex = 4
-        Me._ipMeasure2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me._ipLayer2Box.Location = New System.Drawing.Point(29, 63)
+        Me._ipLayer2Box.Name = "_ipLayer2Box"
+        Me._ipLayer2Box.Size = New System.Drawing.Size(57, 20)
+        Me._ipLayer2Box.TabIndex = 4
+        Me._ipLayer2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        '_ipMeasure1Box
+        '_ipLayer1Box
         '
-        Me._ipMeasure1Box.Location = New System.Drawing.Point(29, 37)
-        Me._ipMeasure1Box.Name = "_ipMeasure1Box"
-        Me._ipMeasure1Box.Size = New System.Drawing.Size(57, 20)
-        Me._ipMeasure1Box.TabIndex = 3
-        Me._ipMeasure1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me._ipLayer1Box.Location = New System.Drawing.Point(29, 37)
+        Me._ipLayer1Box.Name = "_ipLayer1Box"
+        Me._ipLayer1Box.Size = New System.Drawing.Size(57, 20)
+        Me._ipLayer1Box.TabIndex = 3
+        Me._ipLayer1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label8
         '
@@ -689,11 +689,11 @@ Partial Class CargabForm
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents wenn2 As System.Windows.Forms.RadioButton
+    Friend WithEvents _wennerRadio As System.Windows.Forms.RadioButton
     Friend WithEvents _schlumbergerRadio As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _ipLayer2Box As System.Windows.Forms.TextBox
-    Friend WithEvents _ipLayer1Box As System.Windows.Forms.TextBox
+    Friend WithEvents _thicknessLayer2Box As System.Windows.Forms.TextBox
+    Friend WithEvents _thicknessLayer1Box As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents _rhoLayer2Box As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -705,8 +705,8 @@ Partial Class CargabForm
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents conf3 As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents _ipMeasure2Box As System.Windows.Forms.TextBox
-    Friend WithEvents _ipMeasure1Box As System.Windows.Forms.TextBox
+    Friend WithEvents _ipLayer2Box As System.Windows.Forms.TextBox
+    Friend WithEvents _ipLayer1Box As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label

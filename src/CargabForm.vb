@@ -279,8 +279,8 @@ Friend Class CargabForm
             ' the newly loaded curve.
             _rhoLayer1Box.Text = ""
             _rhoLayer2Box.Text = ""
-            _ipLayer1Box.Text = ""
-            _ipLayer2Box.Text = ""
+            _thicknessLayer1Box.Text = ""
+            _thicknessLayer2Box.Text = ""
             conf2.Text = ""
 
             ' Each of the two temporary files is reset to hold a single "0".
@@ -370,8 +370,8 @@ err_Renamed:
                 ivl2(i).Text = pos2(i + 1)
             Next i
 
-            _ipMeasure1Box.Text = ""
-            _ipMeasure2Box.Text = ""
+            _ipLayer1Box.Text = ""
+            _ipLayer2Box.Text = ""
             conf3.Text = ""
 
             FileOpen(1, "C:\xx\GARDATIA\GMPE5G\TempoTabla", OpenMode.Output)
@@ -454,7 +454,7 @@ err_Renamed:
             _schlumbergerRadio.Checked = True
         End If
         If hhi(8) = "Wenner" Then
-            wenn2.Checked = True
+            _wennerRadio.Checked = True
         End If
         ' The last row (k = 35, hhi 281..288) holds the two data file paths and the two confidence
         ' values.
@@ -476,13 +476,13 @@ err_Renamed:
         Next k
 
         ' Layer values exist only on the first two data rows: hhi(22..24) is the first and
-        ' hhi(30..32) the second. The "h" column goes to the _ipLayer boxes.
+        ' hhi(30..32) the second. The "h" column goes to the _thicknessLayer boxes.
         _rhoLayer1Box.Text = hhi(23)
-        _ipLayer1Box.Text = hhi(22)
-        _ipMeasure1Box.Text = hhi(24)
+        _thicknessLayer1Box.Text = hhi(22)
+        _ipLayer1Box.Text = hhi(24)
         _rhoLayer2Box.Text = hhi(31)
-        _ipLayer2Box.Text = hhi(30)
-        _ipMeasure2Box.Text = hhi(32)
+        _thicknessLayer2Box.Text = hhi(30)
+        _ipLayer2Box.Text = hhi(32)
 
 
         graphic.Clear(Color.White)
@@ -666,7 +666,7 @@ SaleL222:
         If _schlumbergerRadio.Checked = True Then
             gun2 = "Schlumberger"
         End If
-        If wenn2.Checked = True Then
+        If _wennerRadio.Checked = True Then
             gun2 = "Wenner"
         End If
 
@@ -691,8 +691,8 @@ SaleL222:
         WriteLine(1, "AB/2", "Rho Med", "Rho Calc", "IP Med", "IP Calc", "h", "Rho", "Carg")
         ' Only the first two data rows carry the layer fields; the remaining rows write "*". The
         ' calculated columns go through CSng, which they passed above.
-        WriteLine(1, ya2(1), vl2(0).Text, CSng(dana(0).Text), ivl2(0).Text, CSng(idana(0).Text), _ipLayer1Box.Text, _rhoLayer1Box.Text, _ipMeasure1Box.Text)
-        WriteLine(1, ya2(2), vl2(1).Text, CSng(dana(1).Text), ivl2(1).Text, CSng(idana(1).Text), _ipLayer2Box.Text, _rhoLayer2Box.Text, _ipMeasure2Box.Text)
+        WriteLine(1, ya2(1), vl2(0).Text, CSng(dana(0).Text), ivl2(0).Text, CSng(idana(0).Text), _thicknessLayer1Box.Text, _rhoLayer1Box.Text, _ipLayer1Box.Text)
+        WriteLine(1, ya2(2), vl2(1).Text, CSng(dana(1).Text), ivl2(1).Text, CSng(idana(1).Text), _thicknessLayer2Box.Text, _rhoLayer2Box.Text, _ipLayer2Box.Text)
         For i = 3 To 33
             WriteLine(1, ya2(i), vl2(i - 1).Text, CSng(dana(i - 1).Text), ivl2(i - 1).Text, CSng(idana(i - 1).Text), "*", "*", "*")
         Next

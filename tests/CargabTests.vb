@@ -36,7 +36,7 @@ Public Class CargabTests
         Assert.Empty(Load(Form.Button4, Form.Button5, file))
         Assert.Equal(file, Form.textarchres.Text)
         Assert.Equal(Enumerable.Repeat("100", 17).Concat(Enumerable.Repeat("1000", 16)), Series("vl2"))
-        Assert.Equal("", Form._rhoLayer1Box.Text & Form._rhoLayer2Box.Text & Form._ipLayer1Box.Text & Form.conf2.Text)
+        Assert.Equal("", Form._rhoLayer1Box.Text & Form._rhoLayer2Box.Text & Form._thicknessLayer1Box.Text & Form.conf2.Text)
         ' 100 sits on the 100 grid line (y = 199) and 1000 on the 1000 line (y = 132).
         Assert.Equal(Color.Red.ToArgb(), Pixel(Form.area3, 50, 199).ToArgb())
         Assert.Equal(Color.Red.ToArgb(), Pixel(Form.area3, 200, 132).ToArgb())
@@ -58,13 +58,13 @@ Public Class CargabTests
 
     <Fact>
     Public Sub CargarIpDrawsTheMagentaCurveOnTheRightScale()
-        Form._ipMeasure1Box.Text = "3"
+        Form._ipLayer1Box.Text = "3"
         Form.conf3.Text = "80"
         Dim file = StepFile("ip.txt", 1, 10)
         Assert.Empty(Load(Form.Button6, Form.Button7, file))
         Assert.Equal(file, Form.textarchip.Text)
         Assert.Equal(Enumerable.Repeat("1", 17).Concat(Enumerable.Repeat("10", 16)), Series("ivl2"))
-        Assert.Equal("", Form._ipMeasure1Box.Text & Form._ipMeasure2Box.Text & Form.conf3.Text)
+        Assert.Equal("", Form._ipLayer1Box.Text & Form._ipLayer2Box.Text & Form.conf3.Text)
         ' On the right scale 1 sits at y = 266 and 10 at y = 199.
         Assert.Equal(Color.Magenta.ToArgb(), Pixel(Form.area3, 50, 266).ToArgb())
         Assert.Equal(Color.Magenta.ToArgb(), Pixel(Form.area3, 200, 199).ToArgb())
@@ -80,9 +80,9 @@ Public Class CargabTests
 
     Private Sub AssertModel()
         Assert.Equal("Pozo 7", Form._modelNameBox.Text)
-        Assert.True(Form.wenn2.Checked)
+        Assert.True(Form._wennerRadio.Checked)
         Assert.Equal({"/datos/res.txt", "/datos/ip.txt", "95", "85"}, {Form.textarchres.Text, Form.textarchip.Text, Form.conf2.Text, Form.conf3.Text})
-        Assert.Equal({"4", "50", "7", "5", "51", "8"}, {Form._ipLayer1Box.Text, Form._rhoLayer1Box.Text, Form._ipMeasure1Box.Text, Form._ipLayer2Box.Text, Form._rhoLayer2Box.Text, Form._ipMeasure2Box.Text})
+        Assert.Equal({"4", "50", "7", "5", "51", "8"}, {Form._thicknessLayer1Box.Text, Form._rhoLayer1Box.Text, Form._ipLayer1Box.Text, Form._thicknessLayer2Box.Text, Form._rhoLayer2Box.Text, Form._ipLayer2Box.Text})
         Assert.All(Series("vl2"), Sub(v) Assert.Equal("100", v))
         Assert.All(Series("dana"), Sub(v) Assert.Equal("10000", v))
         Assert.All(Series("ivl2"), Sub(v) Assert.Equal("1", v))
