@@ -177,10 +177,10 @@ Friend Class CargabForm
     ''' <summary>
     ''' Loads 33 resistivity readings from the file in textarchres and redraws the left chart from
     ''' scratch. A file with fewer than 33 values raises an end-of-file error, which the handler at
-    ''' err_Renamed reports.
+    ''' err reports.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        On Error GoTo err_Renamed
+        On Error GoTo err
 
         Dim archy As String = textarchres.Text
         If archy = "" Then
@@ -225,7 +225,7 @@ Friend Class CargabForm
             Dim i As Integer
             Dim ll(33) As Integer
             Dim pos2(33) As Single
-            Dim löog10ADana(34) As Single
+            Dim log10ADana(34) As Single
             Dim pos(34) As Integer
             Dim kontrol As String
 
@@ -252,14 +252,14 @@ Friend Class CargabForm
             For i = 1 To 33
                 ' A zero or negative reading makes the logarithm -Infinity or NaN. The Integer
                 ' conversion below then raises, and the handler reports it.
-                löog10ADana(i) = Math.Log(pos2(i)) / Math.Log(10)
+                log10ADana(i) = Math.Log(pos2(i)) / Math.Log(10)
             Next i
 
             For i = 1 To 33
                 ' The left scale puts one decade every 67 px with value 1 at y = 333. For example,
                 ' 10 gives 266, 100 gives 199 and 1000 gives 132, which line up with the grid
                 ' lines drawn above.
-                pos(i) = 333 - 67 * (löog10ADana(i))
+                pos(i) = 333 - 67 * (log10ADana(i))
             Next i
 
             forma = New Pen(Color.Red, 2)
@@ -296,7 +296,7 @@ Friend Class CargabForm
 
 ' This is also reached on normal completion with Err.Number = 0. Closing both file numbers covers
 ' whichever was open when the error struck.
-err_Renamed:
+err:
         If Err.Number Then
             MsgBox(Err.Description)
             FileClose(1)
@@ -310,7 +310,7 @@ err_Renamed:
     ''' resistivity load.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        On Error GoTo err_Renamed
+        On Error GoTo err
 
         Dim archy As String = textarchip.Text
         If archy = "" Then
@@ -329,7 +329,7 @@ err_Renamed:
             Dim i As Integer
             Dim ll(33) As Integer
             Dim pos2(33) As Single
-            Dim löog10ADana(34) As Single
+            Dim log10ADana(34) As Single
             Dim pos(34) As Integer
             Dim kontrol As String
 
@@ -349,13 +349,13 @@ err_Renamed:
             FileClose(1)
 
             For i = 1 To 33
-                löog10ADana(i) = Math.Log(pos2(i)) / Math.Log(10)
+                log10ADana(i) = Math.Log(pos2(i)) / Math.Log(10)
             Next i
 
             For i = 1 To 33
                 ' The right scale is one decade above the left: value 1 sits at y = 266 and 0.1 at
                 ' 333, matching the labels drawn above.
-                pos(i) = 266 - 67 * (löog10ADana(i))
+                pos(i) = 266 - 67 * (log10ADana(i))
             Next i
 
             Dim forma As Pen
@@ -384,7 +384,7 @@ err_Renamed:
 
         End If
 
-err_Renamed:
+err:
         If Err.Number Then
             MsgBox(Err.Description)
             FileClose(1)
@@ -579,11 +579,11 @@ err_Renamed:
         Next
 
 
-        Dim löog10ADana(34) As Single
+        Dim log10ADana(34) As Single
 
         For f = 1 To 33
 
-            löog10ADana(f) = Math.Log(dana1(f)) / Math.Log(10)
+            log10ADana(f) = Math.Log(dana1(f)) / Math.Log(10)
         Next
 
 
@@ -591,7 +591,7 @@ err_Renamed:
 
 
         For f = 1 To 33
-            pos3(f) = 266 - 67 * (löog10ADana(f))
+            pos3(f) = 266 - 67 * (log10ADana(f))
         Next f
 
         forma = New Pen(Color.Magenta, 2)
@@ -610,17 +610,17 @@ err_Renamed:
         Next
 
 
-        Dim löog10ADana2(34) As Single
+        Dim log10ADana2(34) As Single
 
 
         For f = 1 To 33
 
-            löog10ADana2(f) = Math.Log(dana2(f)) / Math.Log(10)
+            log10ADana2(f) = Math.Log(dana2(f)) / Math.Log(10)
         Next
 
         Dim pos32(34) As Integer
         For f = 1 To 33
-            pos32(f) = 266 - 67 * (löog10ADana2(f))
+            pos32(f) = 266 - 67 * (log10ADana2(f))
         Next
         forma = New Pen(Color.Cyan, 2)
         For f = 0 To 31
