@@ -23,8 +23,8 @@ Partial Class SevReportForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SevReportForm))
-        Me.muacy2 = New System.Windows.Forms.OpenFileDialog
-        Me.muacy3 = New System.Windows.Forms.SaveFileDialog
+        Me._openFileDialog = New System.Windows.Forms.OpenFileDialog
+        Me._saveFileDialog = New System.Windows.Forms.SaveFileDialog
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
@@ -951,8 +951,8 @@ Partial Class SevReportForm
 
     End Sub
     Friend WithEvents infores As System.Windows.Forms.PictureBox
-    Friend WithEvents muacy2 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents muacy3 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button

@@ -22,7 +22,7 @@ Public Class SevReportForm
         ' Execution also reaches label 888 on success; Err.Number is 0 then, so the message and
         ' close run only after a failure.
         On Error GoTo 888
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ProjectBox.Text = ""
         SevBox.Text = ""
         norte.Text = ""
@@ -48,9 +48,9 @@ Public Class SevReportForm
 
         Dim baddr(0 To 33), bbb(0 To 33) As Single
 
-        If muacy2.FileName = "" Then Exit Sub
-        FileOpen(1, muacy2.FileName, OpenMode.Input)
-        origendatos.Text = muacy2.FileName
+        If _openFileDialog.FileName = "" Then Exit Sub
+        FileOpen(1, _openFileDialog.FileName, OpenMode.Input)
+        origendatos.Text = _openFileDialog.FileName
 
         ' The model layout is 35 records of five fields each, filling a(1) to a(175). A short file
         ' raises a read error, which is handled at 888.
@@ -256,7 +256,7 @@ Public Class SevReportForm
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error GoTo 888
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ProjectBox.Text = ""
         SevBox.Text = ""
         norte.Text = ""
@@ -284,9 +284,9 @@ Public Class SevReportForm
 
         Dim colum1ca, comentarios As String
 
-        If muacy2.FileName = "" Then Exit Sub
-        FileOpen(1, muacy2.FileName, OpenMode.Input)
-        origendatos.Text = muacy2.FileName
+        If _openFileDialog.FileName = "" Then Exit Sub
+        FileOpen(1, _openFileDialog.FileName, OpenMode.Input)
+        origendatos.Text = _openFileDialog.FileName
 
         For i = 0 To 35
             Input(1, Colum1)
@@ -508,10 +508,10 @@ Public Class SevReportForm
 
 
         ' The source file is already closed here, so cancelling the dialog leaves no file open.
-        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If muacy3.FileName = "" Then Exit Sub
+        If _saveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _saveFileDialog.FileName = "" Then Exit Sub
 
-        FileOpen(2, muacy3.FileName, OpenMode.Output)
+        FileOpen(2, _saveFileDialog.FileName, OpenMode.Output)
 
         ' Record 35 writes b(176) to b(180), which places the layer count, file name, project, SEV
         ' and north where Button2 expects them.

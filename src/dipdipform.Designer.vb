@@ -24,8 +24,8 @@ Partial Class dipdipform
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(dipdipform))
         Me.Label1 = New System.Windows.Forms.Label
-        Me.muacy2 = New System.Windows.Forms.OpenFileDialog
-        Me.muacy3 = New System.Windows.Forms.SaveFileDialog
+        Me._openFileDialog = New System.Windows.Forms.OpenFileDialog
+        Me._saveFileDialog = New System.Windows.Forms.SaveFileDialog
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
@@ -223,8 +223,8 @@ Partial Class dipdipform
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents muacy2 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents muacy3 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -89,13 +89,13 @@ erraload:
         On Error GoTo err
         Dim Value As String
 
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        If muacy2.FileName = "" Then
+        If _openFileDialog.FileName = "" Then
             Exit Sub
         End If
 
-        FileOpen(4, muacy2.FileName, OpenMode.Input)
+        FileOpen(4, _openFileDialog.FileName, OpenMode.Input)
 
 
         ' Exactly 33 values are read, in index order. A file with fewer values raises an error,
@@ -107,7 +107,7 @@ erraload:
 
         FileClose(4)
 
-        pathcarg.Text = muacy2.FileName
+        pathcarg.Text = _openFileDialog.FileName
 
 ' This label is also reached on success, where Err.Number is 0. On failure the file number is
 ' closed here, because the read stopped before FileClose.
@@ -123,13 +123,13 @@ err:
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error GoTo err
 
-        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _saveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        If muacy3.FileName = "" Then
+        If _saveFileDialog.FileName = "" Then
             Exit Sub
         End If
 
-        FileOpen(1, muacy3.FileName, OpenMode.Output)
+        FileOpen(1, _saveFileDialog.FileName, OpenMode.Output)
 
 
         For I As Integer = 0 To 32
@@ -140,7 +140,7 @@ err:
 
         FileClose(1)
 
-        pathres.Text = muacy3.FileName
+        pathres.Text = _saveFileDialog.FileName
 
 err:
         If Err.Number = 0 Then
@@ -158,13 +158,13 @@ err:
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         On Error GoTo err
 
-        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _saveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        If muacy3.FileName = "" Then
+        If _saveFileDialog.FileName = "" Then
             Exit Sub
         End If
 
-        FileOpen(3, muacy3.FileName, OpenMode.Output)
+        FileOpen(3, _saveFileDialog.FileName, OpenMode.Output)
 
 
         For I As Integer = 0 To 32
@@ -174,7 +174,7 @@ err:
         FileClose(3)
 
         ' pathcarg shows the IP file's path and pathres the resistivity one.
-        pathcarg.Text = muacy3.FileName
+        pathcarg.Text = _saveFileDialog.FileName
 
 err:
         If Err.Number = 0 Then
@@ -204,13 +204,13 @@ err:
         On Error GoTo err
         Dim Value As String
 
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        If muacy2.FileName = "" Then
+        If _openFileDialog.FileName = "" Then
             Exit Sub
         End If
 
-        FileOpen(2, muacy2.FileName, OpenMode.Input)
+        FileOpen(2, _openFileDialog.FileName, OpenMode.Input)
 
 
         For I As Integer = 0 To 32
@@ -220,7 +220,7 @@ err:
 
         FileClose(2)
 
-        pathres.Text = muacy2.FileName
+        pathres.Text = _openFileDialog.FileName
 
 err:
         If Err.Number = 0 Then

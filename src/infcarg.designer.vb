@@ -23,8 +23,8 @@ Partial Class infcarg
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(infcarg))
-        Me.muacy2 = New System.Windows.Forms.OpenFileDialog
-        Me.muacy3 = New System.Windows.Forms.SaveFileDialog
+        Me._openFileDialog = New System.Windows.Forms.OpenFileDialog
+        Me._saveFileDialog = New System.Windows.Forms.SaveFileDialog
         Me.ProjectTextBox = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.archres = New System.Windows.Forms.TextBox
@@ -633,8 +633,8 @@ Partial Class infcarg
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents muacy2 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents muacy3 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Picture1 As System.Windows.Forms.PictureBox
     Friend WithEvents ProjectTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -22,7 +22,7 @@ Public Class infcarg
         Dim lin1, lin2, lin3, lin4, lin5, lin6, lin7, lin8 As String
 
         On Error GoTo sal1
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Cleared once a file is chosen so fields from an earlier report do not stay on screen with
         ' a new file.
         ProjectTextBox.Text = ""
@@ -36,9 +36,9 @@ Public Class infcarg
         Dim datos(288) As String
 
         '*** Cargar informe Medcalcxx2 ***
-        If muacy2.FileName <> "" Then
-            FileOpen(1, muacy2.FileName, OpenMode.Input, OpenAccess.Default)
-            origendatos.Text = muacy2.FileName
+        If _openFileDialog.FileName <> "" Then
+            FileOpen(1, _openFileDialog.FileName, OpenMode.Input, OpenAccess.Default)
+            origendatos.Text = _openFileDialog.FileName
             For i = 0 To 35
                 Input(1, lin1)
                 Input(1, lin2)
@@ -197,7 +197,7 @@ sal1:
         Dim lin1, lin2, lin3, lin4, lin5, lin6, lin7, lin8 As String
 
         On Error GoTo sal1
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ProjectTextBox.Text = ""
         SoundingTextBox.Text = ""
         norte.Text = ""
@@ -209,9 +209,9 @@ sal1:
         Dim datos(296) As String
 
         '*** Cargar informe Medcalcxx2 ***
-        If muacy2.FileName <> "" Then
-            FileOpen(1, muacy2.FileName, OpenMode.Input, OpenAccess.Default)
-            origendatos.Text = muacy2.FileName
+        If _openFileDialog.FileName <> "" Then
+            FileOpen(1, _openFileDialog.FileName, OpenMode.Input, OpenAccess.Default)
+            origendatos.Text = _openFileDialog.FileName
             For i = 0 To 36
                 Input(1, lin1)
                 Input(1, lin2)
@@ -402,9 +402,9 @@ sal1:
         datos(295) = "*"
         datos(296) = "*"
 
-        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If muacy3.FileName <> "" Then
-            FileOpen(2, muacy3.FileName, OpenMode.Output, OpenAccess.Default)
+        If _saveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _saveFileDialog.FileName <> "" Then
+            FileOpen(2, _saveFileDialog.FileName, OpenMode.Output, OpenAccess.Default)
             ' Writes 37 groups of eight, which is the 296-value report layout that Button2 reads
             ' back. WriteLine quotes each string, so commas in the comments survive Input on
             ' reload.

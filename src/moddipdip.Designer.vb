@@ -42,8 +42,8 @@ Partial Class moddipdip
         Me.AsistenteDipDipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripSeparator
         Me.AcercaDeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.muacy2 = New System.Windows.Forms.OpenFileDialog
-        Me.muacy3 = New System.Windows.Forms.SaveFileDialog
+        Me._openFileDialog = New System.Windows.Forms.OpenFileDialog
+        Me._saveFileDialog = New System.Windows.Forms.SaveFileDialog
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Button8 = New System.Windows.Forms.Button
         Me.Button7 = New System.Windows.Forms.Button
@@ -695,8 +695,8 @@ Partial Class moddipdip
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AcercaDeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CargaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents muacy2 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents muacy3 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents area1 As System.Windows.Forms.PictureBox

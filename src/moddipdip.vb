@@ -82,12 +82,12 @@ Public Class moddipdip
         Dim ali6 As Graphics
         Dim br As SolidBrush
         ' A cancelled dialog keeps the name chosen before, so its result is checked first.
-        If muacy2.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If muacy2.FileName = "" Then Exit Sub
+        If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _openFileDialog.FileName = "" Then Exit Sub
 
         Dim y, ch, ch2, ch3 As String
         Dim itxx, itxxin As Integer
-        FileOpen(1, muacy2.FileName, OpenMode.Input)
+        FileOpen(1, _openFileDialog.FileName, OpenMode.Input)
 
         ' The model file holds four records of four comma-separated fields, read in order into
         ' top(1) to top(16); top(0) is never used. This order must match the WriteLine calls in
@@ -329,10 +329,10 @@ errw:
     Private Sub GuardarModeloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarModeloToolStripMenuItem.Click
         On Error GoTo err1
         ' A cancelled dialog keeps the name chosen before, so its result is checked first.
-        If muacy3.ShowDialog() <> DialogResult.OK Then Exit Sub
-        If muacy3.FileName = "" Then Exit Sub
+        If _saveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If _saveFileDialog.FileName = "" Then Exit Sub
 
-        FileOpen(1, muacy3.FileName, OpenMode.Output)
+        FileOpen(1, _saveFileDialog.FileName, OpenMode.Output)
         WriteLine(1, ResistivityMinBox.Text, ResistivityMaxBox.Text, cargmin.Text, cargmax.Text)
         WriteLine(1, rutares.Text, rutacarg.Text, ElectrodeANorthBox.Text, ElectrodeBNorthBox.Text)
         WriteLine(1, ElectrodeAEastBox.Text, ElectrodeBEastBox.Text, ElectrodeAZBox.Text, ElectrodeBZBox.Text)

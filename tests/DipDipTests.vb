@@ -40,7 +40,7 @@ Public Class DipDipTests
     Public Sub CargarModeloFillsTheBoxesAndColoursEachPointByItsBin()
         Dim res = DataFile("res.txt", {10.0, 15, 70, 45}.Concat(Enumerable.Repeat(40.0, 29)))
         Dim ip = DataFile("ip.txt", {0.0, 1, 12}.Concat(Enumerable.Repeat(5.0, 30)))
-        Assert.Empty(Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form.muacy2, ModelFile(res, ip)))
+        Assert.Empty(Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form._openFileDialog, ModelFile(res, ip)))
         Assert.Equal({"10", "70", "0", "12", res, ip}, {Form.ResistivityMinBox.Text, Form.ResistivityMaxBox.Text, Form.cargmin.Text, Form.cargmax.Text, Form.rutares.Text, Form.rutacarg.Text})
         Assert.Equal({"100", "200", "300", "400", "5", "6", "caliza, fracturada"},
                      {Form.ElectrodeANorthBox.Text, Form.ElectrodeBNorthBox.Text, Form.ElectrodeAEastBox.Text, Form.ElectrodeBEastBox.Text, Form.ElectrodeAZBox.Text, Form.ElectrodeBZBox.Text, Form.CommentsBox.Text})
@@ -62,10 +62,10 @@ Public Class DipDipTests
     <Fact>
     Public Sub CargarModeloReportsAShortDataFile()
         Dim res = DataFile("res.txt", {10, 15, 70})
-        Assert.Single(Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form.muacy2, ModelFile(res, res)))
+        Assert.Single(Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form._openFileDialog, ModelFile(res, res)))
         ' The failed read leaves no data file open: a good one loads next.
         Dim good = DataFile("good.txt", Enumerable.Repeat(40.0, 33))
-        Assert.Empty(Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form.muacy2, ModelFile(good, good)))
+        Assert.Empty(Run(Sub() Form.CargarModeloToolStripMenuItem.PerformClick(), Form._openFileDialog, ModelFile(good, good)))
     End Sub
 
     <Fact>
@@ -80,15 +80,15 @@ Public Class DipDipTests
         Form.ElectrodeBZBox.Text = "9"
         Form.CommentsBox.Text = "uno, dos"
         Dim saved = PathOf("copia.txt")
-        Assert.Equal({"Modelo guardado exitosamente"}, Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form.muacy3, saved))
+        Assert.Equal({"Modelo guardado exitosamente"}, Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form._saveFileDialog, saved))
         Form.CommentsBox.Text = "tres"
-        Assert.Empty(Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form.muacy3))
+        Assert.Empty(Run(Sub() Form.GuardarModeloToolStripMenuItem.PerformClick(), Form._saveFileDialog))
 
         Principal.Show()
         Principal.DipDipToolStripMenuItem.PerformClick()
         Dim again = Opened(Of moddipdip)()
         ' The data files do not exist, so the drawing stops with a message after the boxes are filled.
-        Assert.Single(Run(Sub() again.CargarModeloToolStripMenuItem.PerformClick(), again.muacy2, saved))
+        Assert.Single(Run(Sub() again.CargarModeloToolStripMenuItem.PerformClick(), again._openFileDialog, saved))
         Assert.Equal({"1", "100", "2", "20", "/datos/res.txt", "/datos/ip.txt", "7", "9", "uno, dos"},
                      {again.ResistivityMinBox.Text, again.ResistivityMaxBox.Text, again.cargmin.Text, again.cargmax.Text, again.rutares.Text, again.rutacarg.Text, again.ElectrodeANorthBox.Text, again.ElectrodeBZBox.Text, again.CommentsBox.Text})
     End Sub
@@ -129,7 +129,7 @@ Public Class DipDipTests
                 boxes(i).Text = CStr(i * 3)
             Next
             Dim file = PathOf(dataSet.Name & ".txt")
-            Assert.Empty(Run(Sub() dataSet.Save.PerformClick(), f.muacy3, file))
+            Assert.Empty(Run(Sub() dataSet.Save.PerformClick(), f._saveFileDialog, file))
             Assert.Equal(file, dataSet.PathBox.Text)
             Assert.Equal(33, IO.File.ReadAllLines(file).Length)
 
@@ -137,17 +137,17 @@ Public Class DipDipTests
             Assert.All(boxes.Take(33), Sub(b) Assert.Equal("", b.Text))
             Assert.Equal("", dataSet.PathBox.Text)
             ' A cancelled save does not write the cleared set over the file.
-            Assert.Empty(Run(Sub() dataSet.Save.PerformClick(), f.muacy3))
+            Assert.Empty(Run(Sub() dataSet.Save.PerformClick(), f._saveFileDialog))
 
-            Assert.Empty(Run(Sub() dataSet.Load.PerformClick(), f.muacy2, file))
+            Assert.Empty(Run(Sub() dataSet.Load.PerformClick(), f._openFileDialog, file))
             Assert.Equal(Enumerable.Range(0, 33).Select(Function(i) CStr(i * 3)), boxes.Take(33).Select(Function(b) b.Text))
             Assert.Equal(file, dataSet.PathBox.Text)
             ' A cancelled load keeps what was typed since.
             boxes(0).Text = "x"
-            Assert.Empty(Run(Sub() dataSet.Load.PerformClick(), f.muacy2))
+            Assert.Empty(Run(Sub() dataSet.Load.PerformClick(), f._openFileDialog))
             Assert.Equal("x", boxes(0).Text)
 
-            Assert.Single(Run(Sub() dataSet.Load.PerformClick(), f.muacy2, DataFile("corto.txt", {1, 2})))
+            Assert.Single(Run(Sub() dataSet.Load.PerformClick(), f._openFileDialog, DataFile("corto.txt", {1, 2})))
         Next
         f.Button7.PerformClick()
         Assert.True(f.IsDisposed)

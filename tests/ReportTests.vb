@@ -16,7 +16,7 @@ Public Class ReportTests
     <Fact>
     Public Sub InformeIpResLoadsTheModelAndRoundTripsTheReport()
         Dim f = OpenInfcarg()
-        Assert.Empty(Run(Sub() f.Button1.PerformClick(), f.muacy2, ModelFile("modelo.txt")))
+        Assert.Empty(Run(Sub() f.Button1.PerformClick(), f._openFileDialog, ModelFile("modelo.txt")))
         Assert.Equal({"Pozo 7", "Wenner", "/datos/res.txt", "/datos/ip.txt"}, {f.TagTextBox.Text, f.arreglo.Text, f.archres.Text, f.archip.Text})
         Assert.Equal({"4", "5", "50", "51", "7", "8"}, {f.HTextBox1.Text, f.HTextBox2.Text, f.ResTextBox1.Text, f.ResTextBox2.Text, f.IpTextBox1.Text, f.IpTextBox2.Text})
         ' Rho measured 100 (y = 101) and calculated 10000 (y = 35); IP measured 1 (y = 133) and
@@ -32,16 +32,16 @@ Public Class ReportTests
         f.ZetaTextBox.Text = "812"
         f.CommentsTextBox.Text = "arcillas, saturadas"
         Dim report = PathOf("informe.txt")
-        Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f.muacy3, report))
+        Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f._saveFileDialog, report))
         Assert.Equal(37, IO.File.ReadAllLines(report).Length)
         Dim written = IO.File.ReadAllText(report)
         f.CommentsTextBox.Text = "otro"
-        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f.muacy3))
+        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f._saveFileDialog))
         Assert.Equal(written, IO.File.ReadAllText(report))
 
         f.Button4.PerformClick()
         f = OpenInfcarg()
-        Assert.Empty(Run(Sub() f.Button2.PerformClick(), f.muacy2, report))
+        Assert.Empty(Run(Sub() f.Button2.PerformClick(), f._openFileDialog, report))
         Assert.Equal({"Proyecto Sur", "S-3", "6300100", "350200", "812", "arcillas, saturadas"},
                      {f.ProjectTextBox.Text, f.SoundingTextBox.Text, f.norte.Text, f.EastTextBox.Text, f.ZetaTextBox.Text, f.CommentsTextBox.Text})
         Assert.Equal({"Pozo 7", "Wenner", "4", "51"}, {f.TagTextBox.Text, f.arreglo.Text, f.HTextBox1.Text, f.ResTextBox2.Text})
@@ -78,7 +78,7 @@ Public Class ReportTests
     <Fact>
     Public Sub InformeSevLoadsTheModelDrawsTheLayersAndRoundTripsTheReport()
         Dim f = OpenSev()
-        Assert.Empty(Run(Sub() f.Button1.PerformClick(), f.muacy2, SevModel("sev.txt", "3")))
+        Assert.Empty(Run(Sub() f.Button1.PerformClick(), f._openFileDialog, SevModel("sev.txt", "3")))
         Assert.Equal({"SEV 12", "Schlumberger", "3", "/datos/sev12.txt"}, {f.TagBox.Text, f.arreglo.Text, f.ncapas.Text, f.FileBox.Text})
         Assert.Equal({"80", "20", "300", "*"}, {f.ResistivityBox10.Text, f.ResistivityBox11.Text, f.ResistivityBox12.Text, f.ResistivityBox13.Text})
         Assert.Equal({"2", "6", "*"}, {f.ThicknessBox10.Text, f.ThicknessBox11.Text, f.ThicknessBox12.Text})
@@ -98,15 +98,15 @@ Public Class ReportTests
         f.AltitudeBox.Text = "812"
         f.CommentsBox.Text = "gravas, secas"
         Dim report = PathOf("informe.txt")
-        Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f.muacy3, report))
+        Assert.Equal({"Archivo guardado exitosamente"}, Run(Sub() f.Button3.PerformClick(), f._saveFileDialog, report))
         Dim written = IO.File.ReadAllText(report)
         f.CommentsBox.Text = "otro"
-        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f.muacy3))
+        Assert.Empty(Run(Sub() f.Button3.PerformClick(), f._saveFileDialog))
         Assert.Equal(written, IO.File.ReadAllText(report))
 
         f.Button4.PerformClick()
         f = OpenSev()
-        Assert.Empty(Run(Sub() f.Button2.PerformClick(), f.muacy2, report))
+        Assert.Empty(Run(Sub() f.Button2.PerformClick(), f._openFileDialog, report))
         Assert.Equal({"Proyecto Sur", "12", "6300100", "350200", "812", "gravas, secas"},
                      {f.ProjectBox.Text, f.SevBox.Text, f.norte.Text, f.EastBox.Text, f.AltitudeBox.Text, f.CommentsBox.Text})
         Assert.Equal({"SEV 12", "3", "80", "6"}, {f.TagBox.Text, f.ncapas.Text, f.ResistivityBox10.Text, f.ThicknessBox11.Text})
@@ -115,6 +115,6 @@ Public Class ReportTests
     <Fact>
     Public Sub InformeSevRefusesANonNumericLayerCount()
         Dim f = OpenSev()
-        Assert.Single(Run(Sub() f.Button1.PerformClick(), f.muacy2, SevModel("sev.txt", "tres")))
+        Assert.Single(Run(Sub() f.Button1.PerformClick(), f._openFileDialog, SevModel("sev.txt", "tres")))
     End Sub
 End Class
