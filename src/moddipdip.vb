@@ -5,39 +5,39 @@
 Public Class moddipdip
 
     Private Sub ManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualToolStripMenuItem.Click
-        Dim rk3 As New WAyuda
-        rk3.Show()
+        Dim formi As New WAyuda
+        formi.Show()
 
     End Sub
 
     Private Sub AcercaDeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem.Click
-        Dim ak3 As New WSEV
-        ak3.Show()
+        Dim formi As New WSEV
+        formi.Show()
     End Sub
 
     Private Sub AsistenteSHibToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AsistenteSHibToolStripMenuItem.Click
-        Dim ak4 As New WSH
-        ak4.Show()
+        Dim formi As New WSH
+        formi.Show()
     End Sub
 
     Private Sub AsistenteDipDipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AsistenteDipDipToolStripMenuItem.Click
-        Dim ak5 As New WDD
-        ak5.Show()
+        Dim formi As New WDD
+        formi.Show()
     End Sub
 
     Private Sub AcercaDeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem1.Click
-        Dim ak6 As New WADE
-        ak6.Show()
+        Dim formi As New WADE
+        formi.Show()
     End Sub
 
     Private Sub EdiciónToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdiciónToolStripMenuItem.Click
-        Dim ber As New dipdipform
-        ber.Show()
+        Dim formi As New dipdipform
+        formi.Show()
     End Sub
 
     Private Sub VerModeloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerModeloToolStripMenuItem.Click
-        Dim rk As New leer
-        rk.Show()
+        Dim formi As New leer
+        formi.Show()
     End Sub
 
     ''' <summary>
@@ -52,14 +52,14 @@ Public Class moddipdip
     ''' Hides this form instead of closing it, so its field values remain when it is shown again.
     ''' </summary>
     Private Sub ResistividadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResistividadToolStripMenuItem.Click
-        Dim muac9 As New pan
-        muac9.Show()
+        Dim formi As New pan
+        formi.Show()
         Me.Visible = False
     End Sub
 
     Private Sub CargaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CargaToolStripMenuItem.Click
-        Dim muac10 As New CargabForm
-        muac10.Show()
+        Dim formi As New CargabForm
+        formi.Show()
         Me.Visible = False
     End Sub
 
@@ -378,8 +378,8 @@ err1:
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim akf As New WDD
-        akf.Show()
+        Dim formi As New WDD
+        formi.Show()
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
