@@ -68,18 +68,11 @@ Public Class moddipdip
 
 
         Dim top(16) As String
-        Dim r(33) As Single
-        Dim r2(33) As Single
         Dim yaxis(33) As Integer
-        Dim xaxis(33) As Integer
         Dim h1 As Graphics       'Definimos gráficos para área 1
         Dim h2 As Graphics         'Definimos gráficos para área 2
         Dim ali1 As Graphics
         Dim ali2 As Graphics
-        Dim ali3 As Graphics
-        Dim ali5 As Graphics
-        Dim ali4 As Graphics
-        Dim ali6 As Graphics
         Dim br As SolidBrush
         ' A cancelled dialog keeps the name chosen before, so its result is checked first.
         If _openFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -302,14 +295,12 @@ Public Class moddipdip
         ali2.Dispose()
         ' Exit Sub keeps the normal path from running into the error handler.
         Exit Sub
-        Dim fr As String
 ' Any failure lands here, including a data file shorter than 33 values or a non-numeric scale box.
 ' All three file numbers are closed so the next load can open them again instead of failing on a
 ' number already in use.
 errw:
         If Err.Number <> 0 Then
-            fr = Err.Description
-            MsgBox(fr)
+            MsgBox(Err.Description)
             FileClose(1)
             FileClose(2)
             FileClose(3)
@@ -347,11 +338,8 @@ errw:
 
         Exit Sub
 err1:
-        Dim frr As String
-
         If Err.Number <> 0 Then
-            frr = Err.Description
-            MsgBox(frr)
+            MsgBox(Err.Description)
             ' Closing file 1 here keeps a failed save from leaving the number open for the next
             ' save or load.
             FileClose(1)
@@ -365,7 +353,7 @@ err1:
         Dim br As SolidBrush
         g = area1.CreateGraphics()              'Creamos un campo de pintado en el área
         br = New SolidBrush(Color.FromArgb(200, 0, 0, 50))
-        Dim p As New Pen(Color.Black, (CInt((Me.Width = 2))))
+        Dim p As New Pen(Color.Black, 2)
         g.FillEllipse(br, New Rectangle(20, 40, 20, 20))
 
         g.DrawString("Rho", New Font(FontFamily.GenericSansSerif, 8, FontStyle.Regular), New SolidBrush(Color.Black), 20, 40)
@@ -401,15 +389,13 @@ err1:
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' If a scale box is not numeric, CSng fails and the error text is shown instead.
         On Error GoTo err
-        Dim top1(0 To 7), tabla(0 To 7) As String       'Para la leyenda
+        Dim tabla(0 To 7) As String       'Para la leyenda
         Dim tabla2(0 To 7) As String
         Dim s1 As Single
         Dim s2 As Single
         Dim ip, ip2 As Single
-        Dim ax As String
-        Dim itxx, itxxin As Integer
+        Dim itxxin As Integer
         Dim br As SolidBrush
-        Dim h2 As Graphics         'Definimos gráficos para área 2
         Dim ali1 As Graphics
         Dim ali2 As Graphics
 
@@ -448,24 +434,24 @@ err1:
         tabla2(6) = Fix(CDbl(cargmin.Text) + (5 * ip2)) & " a " & Fix(CDbl(cargmin.Text) + (6 * ip2))
         tabla2(7) = ">= " & Fix(cargmax.Text)
 
-        h2 = colorres.CreateGraphics
+        ali2 = colorres.CreateGraphics
         ali1 = colorip.CreateGraphics
-        h2.Clear(Color.White)
+        ali2.Clear(Color.White)
         ali1.Clear(Color.White)
         br = New SolidBrush(Color.FromArgb(200, 0, 0, 50))
 
         '------------------------Cuadros para la leyenda de la Area 1
 
-        h2.FillRectangle(br, New Rectangle(5, 10, 30, 15))
-        h2.FillRectangle(Brushes.DarkBlue, New Rectangle(5, 25, 30, 15))
-        h2.FillRectangle(Brushes.Blue, New Rectangle(5, 40, 30, 15))
-        h2.FillRectangle(Brushes.Green, New Rectangle(5, 55, 30, 15))
-        h2.FillRectangle(Brushes.Yellow, New Rectangle(5, 70, 30, 15))
-        h2.FillRectangle(Brushes.Orange, New Rectangle(5, 85, 30, 15))
-        h2.FillRectangle(Brushes.Red, New Rectangle(5, 100, 30, 15))
-        h2.FillRectangle(Brushes.DarkRed, New Rectangle(5, 115, 30, 15))
+        ali2.FillRectangle(br, New Rectangle(5, 10, 30, 15))
+        ali2.FillRectangle(Brushes.DarkBlue, New Rectangle(5, 25, 30, 15))
+        ali2.FillRectangle(Brushes.Blue, New Rectangle(5, 40, 30, 15))
+        ali2.FillRectangle(Brushes.Green, New Rectangle(5, 55, 30, 15))
+        ali2.FillRectangle(Brushes.Yellow, New Rectangle(5, 70, 30, 15))
+        ali2.FillRectangle(Brushes.Orange, New Rectangle(5, 85, 30, 15))
+        ali2.FillRectangle(Brushes.Red, New Rectangle(5, 100, 30, 15))
+        ali2.FillRectangle(Brushes.DarkRed, New Rectangle(5, 115, 30, 15))
         For itxxin = 0 To 7
-            h2.DrawString(tabla(7 - itxxin), New Font(FontFamily.GenericSansSerif, 9, FontStyle.Regular), New SolidBrush(Color.Black), 40, 10 + (15 * itxxin))
+            ali2.DrawString(tabla(7 - itxxin), New Font(FontFamily.GenericSansSerif, 9, FontStyle.Regular), New SolidBrush(Color.Black), 40, 10 + (15 * itxxin))
         Next
         '------------------------Cuadros para la leyenda de la Area 2
         ali1.FillRectangle(br, New Rectangle(5, 115, 30, 15))
@@ -482,8 +468,7 @@ err1:
         Next
         Exit Sub
 err:    If Err.Number <> 0 Then
-            ax = Err.Description
-            MsgBox(ax)
+            MsgBox(Err.Description)
         End If
     End Sub
 
