@@ -81,7 +81,6 @@ Public Class dipdipform
             Me.Controls.Add(ip1(i))
         Next
 erraload:
-        Dim ninguna As Integer = 10
 
     End Sub
 

@@ -37,7 +37,7 @@ Public Class infcarg
 
         '*** Cargar informe Medcalcxx2 ***
         If _openFileDialog.FileName <> "" Then
-            FileOpen(1, _openFileDialog.FileName, OpenMode.Input, OpenAccess.Default)
+            FileOpen(1, _openFileDialog.FileName, OpenMode.Input)
             origendatos.Text = _openFileDialog.FileName
             For i = 0 To 35
                 Input(1, lin1)
@@ -57,9 +57,7 @@ Public Class infcarg
                 datos(7 + 8 * i) = lin7
                 datos(8 + 8 * i) = lin8
             Next
-            Dim ignoroc2(0) As Integer
-            ignoroc2(0) = 1
-            FileClose(ignoroc2)
+            FileClose(1)
 
             ' Fixed positions: 1 is the tag and 8 the mode. 281 and 282 are the Res and Carg file
             ' names. 22 to 24 and 30 to 32 hold h, Rho and Carg for the two layers.
@@ -184,9 +182,7 @@ sal1:
             ' apart. File 1 is closed here because an error can leave it open.
             If Err.Number <> 0 Then
                 MsgBox(Err.Description)
-                ReDim ignoroc2(0)
-                ignoroc2(0) = 1
-                FileClose(ignoroc2)
+                FileClose(1)
             End If
 
         End If
@@ -210,7 +206,7 @@ sal1:
 
         '*** Cargar informe Medcalcxx2 ***
         If _openFileDialog.FileName <> "" Then
-            FileOpen(1, _openFileDialog.FileName, OpenMode.Input, OpenAccess.Default)
+            FileOpen(1, _openFileDialog.FileName, OpenMode.Input)
             origendatos.Text = _openFileDialog.FileName
             For i = 0 To 36
                 Input(1, lin1)
@@ -230,9 +226,7 @@ sal1:
                 datos(7 + 8 * i) = lin7
                 datos(8 + 8 * i) = lin8
             Next
-            Dim ignoroc2(0) As Integer
-            ignoroc2(0) = 1
-            FileClose(ignoroc2)
+            FileClose(1)
 
             TagTextBox.Text = datos(1)
             arreglo.Text = datos(8)
@@ -346,9 +340,7 @@ sal1:
 
             If Err.Number <> 0 Then
                 MsgBox(Err.Description)
-                ReDim ignoroc2(0)
-                ignoroc2(0) = 1
-                FileClose(ignoroc2)
+                FileClose(1)
             End If
 
         End If
@@ -367,7 +359,7 @@ sal1:
         ' lands in sal1.
         orig = origendatos.Text
 
-        FileOpen(1, orig, OpenMode.Input, OpenAccess.Default)
+        FileOpen(1, orig, OpenMode.Input)
         ' The source is always read as 36 groups of eight (288 values), even when it is a report.
         ' Values 289 to 296 therefore always come from the form fields, never from the file.
         For i = 0 To 35
@@ -388,9 +380,7 @@ sal1:
             datos(7 + 8 * i) = lin7
             datos(8 + 8 * i) = lin8
         Next
-        Dim ignoroc2(0) As Integer
-        ignoroc2(0) = 1
-        FileClose(ignoroc2)
+        FileClose(1)
 
         datos(289) = ProjectTextBox.Text
         datos(290) = SoundingTextBox.Text
@@ -404,16 +394,14 @@ sal1:
 
         If _saveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If _saveFileDialog.FileName <> "" Then
-            FileOpen(2, _saveFileDialog.FileName, OpenMode.Output, OpenAccess.Default)
+            FileOpen(2, _saveFileDialog.FileName, OpenMode.Output)
             ' Writes 37 groups of eight, which is the 296-value report layout that Button2 reads
             ' back. WriteLine quotes each string, so commas in the comments survive Input on
             ' reload.
             For i = 0 To 36
                 WriteLine(2, datos(1 + 8 * i), datos(2 + 8 * i), datos(3 + 8 * i), datos(4 + 8 * i), datos(5 + 8 * i), datos(6 + 8 * i), datos(7 + 8 * i), datos(8 + 8 * i))
             Next
-            ReDim ignoroc2(0)
-            ignoroc2(0) = 2
-            FileClose(ignoroc2)
+            FileClose(2)
             MsgBox("Archivo guardado exitosamente")
         End If
 
@@ -421,12 +409,8 @@ sal1:
         ' Closes both file numbers, since the error can occur while either file is open.
         If Err.Number <> 0 Then
             MsgBox(Err.Description)
-            ReDim ignoroc2(0)
-            ignoroc2(0) = 1
-            FileClose(ignoroc2)
-            ReDim ignoroc2(0)
-            ignoroc2(0) = 2
-            FileClose(ignoroc2)
+            FileClose(1)
+            FileClose(2)
         End If
 888:
     End Sub
