@@ -44,7 +44,7 @@ Public Class SevReportForm
         Dim dduao(0 To 13), hedepe(0 To 13) As Single
         Dim dden, hho, ndden As Single
         Dim panel1, R As System.Drawing.Graphics
-        Dim azul, rojo, papo As System.Drawing.Pen
+        Dim negro, rojo, azul As System.Drawing.Pen
 
         Dim baddr(0 To 33), bbb(0 To 33) As Single
 
@@ -185,19 +185,19 @@ Public Class SevReportForm
         R = Me.grafores.CreateGraphics()
         R.Clear(Color.White)
 
-        azul = New Pen(Color.Black, 2)
+        negro = New Pen(Color.Black, 2)
         ' The grid lines are about 33 px apart. Each vertical step is one decade of the log scale
         ' below.
-        R.DrawLine(azul, 0, 133, 167, 133)
-        R.DrawLine(azul, 0, 33, 167, 33)
-        R.DrawLine(azul, 0, 67, 167, 67)
-        R.DrawLine(azul, 0, 100, 167, 100)
-        R.DrawLine(azul, 0, 133, 167, 133)
-        R.DrawLine(azul, 0, 167, 167, 167)
-        R.DrawLine(azul, 33, 0, 33, 167)
-        R.DrawLine(azul, 67, 0, 67, 167)
-        R.DrawLine(azul, 100, 0, 100, 167)
-        R.DrawLine(azul, 133, 0, 133, 167)
+        R.DrawLine(negro, 0, 133, 167, 133)
+        R.DrawLine(negro, 0, 33, 167, 33)
+        R.DrawLine(negro, 0, 67, 167, 67)
+        R.DrawLine(negro, 0, 100, 167, 100)
+        R.DrawLine(negro, 0, 133, 167, 133)
+        R.DrawLine(negro, 0, 167, 167, 167)
+        R.DrawLine(negro, 33, 0, 33, 167)
+        R.DrawLine(negro, 67, 0, 67, 167)
+        R.DrawLine(negro, 100, 0, 100, 167)
+        R.DrawLine(negro, 133, 0, 133, 167)
 
         ' These are the x positions of 34 points across the 133 px width. j=33 gives 133, the
         ' right edge.
@@ -231,9 +231,9 @@ Public Class SevReportForm
             R.DrawLine(rojo, iu(j), baddr(j + 1), iu(j + 1), baddr(j + 2))
         Next
 
-        papo = New Pen(Color.Blue, 2)
+        azul = New Pen(Color.Blue, 2)
         For j = 0 To 31
-            R.DrawLine(papo, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
+            R.DrawLine(azul, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
         Next
         panel1.Dispose()
         R.Dispose()
@@ -268,7 +268,7 @@ Public Class SevReportForm
         Dim iu(0 To 33) As Integer
 
         ' archivo de texto
-        Dim Colum1, Colum2, Colum3, ncapas1, hstrin As String
+        Dim Colum1, Colum2, Colum3, este, altitud As String
         Dim Colum1a As String
         Dim i, j, k, ncalc As Integer
         Dim s1(0 To 14), s0(0 To 14) As String
@@ -278,7 +278,7 @@ Public Class SevReportForm
         Dim dduao(0 To 13), hedepe(0 To 13) As Single
         Dim dden, hho, ndden As Single
         Dim panel1, R As System.Drawing.Graphics
-        Dim azul, rojo, papo As System.Drawing.Pen
+        Dim negro, rojo, azul As System.Drawing.Pen
 
         Dim baddr(0 To 33), bbb(0 To 33) As Single
 
@@ -301,12 +301,12 @@ Public Class SevReportForm
             a(5 + 5 * i) = Colum1a
         Next
         ' The final three values land in a(181) to a(183). These are east, altitude and comments
-        ' as written by Button3, whatever the variable names say.
-        Input(1, ncapas1)
-        Input(1, hstrin)
+        ' as written by Button3.
+        Input(1, este)
+        Input(1, altitud)
         Input(1, comentarios) ' comentarios
-        a(181) = ncapas1
-        a(182) = hstrin
+        a(181) = este
+        a(182) = altitud
         a(183) = comentarios
 
         FileClose(1)
@@ -411,17 +411,17 @@ Public Class SevReportForm
         R = Me.grafores.CreateGraphics()
         R.Clear(Color.White)
 
-        azul = New Pen(Color.Black, 2)
-        R.DrawLine(azul, 0, 133, 167, 133)
-        R.DrawLine(azul, 0, 33, 167, 33)
-        R.DrawLine(azul, 0, 67, 167, 67)
-        R.DrawLine(azul, 0, 100, 167, 100)
-        R.DrawLine(azul, 0, 133, 167, 133)
-        R.DrawLine(azul, 0, 167, 167, 167)
-        R.DrawLine(azul, 33, 0, 33, 167)
-        R.DrawLine(azul, 67, 0, 67, 167)
-        R.DrawLine(azul, 100, 0, 100, 167)
-        R.DrawLine(azul, 133, 0, 133, 167)
+        negro = New Pen(Color.Black, 2)
+        R.DrawLine(negro, 0, 133, 167, 133)
+        R.DrawLine(negro, 0, 33, 167, 33)
+        R.DrawLine(negro, 0, 67, 167, 67)
+        R.DrawLine(negro, 0, 100, 167, 100)
+        R.DrawLine(negro, 0, 133, 167, 133)
+        R.DrawLine(negro, 0, 167, 167, 167)
+        R.DrawLine(negro, 33, 0, 33, 167)
+        R.DrawLine(negro, 67, 0, 67, 167)
+        R.DrawLine(negro, 100, 0, 100, 167)
+        R.DrawLine(negro, 133, 0, 133, 167)
 
         For j = 0 To 33 ' nivel
             iu(j) = j * 133 / 33
@@ -447,9 +447,9 @@ Public Class SevReportForm
             R.DrawLine(rojo, iu(j), baddr(j + 1), iu(j + 1), baddr(j + 2))
         Next
 
-        papo = New Pen(Color.Blue, 2)
+        azul = New Pen(Color.Blue, 2)
         For j = 0 To 31
-            R.DrawLine(papo, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
+            R.DrawLine(azul, iu(j), ram(j + 1), iu(j + 1), ram(j + 2))
         Next
         panel1.Dispose()
         R.Dispose()
