@@ -33,7 +33,7 @@ Partial Class LoadabilityForm
         '
         Me.PlotBox.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.PlotBox.Location = New System.Drawing.Point(3, 0)
-        Me.PlotBox.Name = "area"
+        Me.PlotBox.Name = "PlotBox"
         Me.PlotBox.Size = New System.Drawing.Size(356, 492)
         Me.PlotBox.TabIndex = 0
         Me.PlotBox.TabStop = False
@@ -68,7 +68,7 @@ Partial Class LoadabilityForm
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximumSize = New System.Drawing.Size(380, 572)
         Me.MinimumSize = New System.Drawing.Size(380, 572)
-        Me.Name = "tab44"
+        Me.Name = "LoadabilityForm"
         Me.Text = "Cargabilidad"
         CType(Me.PlotBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

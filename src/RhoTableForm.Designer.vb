@@ -50,7 +50,7 @@ Partial Class RhoTableForm
         'PlotBox
         '
         Me.PlotBox.Location = New System.Drawing.Point(0, 1)
-        Me.PlotBox.Name = "area"
+        Me.PlotBox.Name = "PlotBox"
         Me.PlotBox.Size = New System.Drawing.Size(241, 491)
         Me.PlotBox.TabIndex = 2
         Me.PlotBox.TabStop = False
@@ -67,7 +67,7 @@ Partial Class RhoTableForm
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximumSize = New System.Drawing.Size(260, 572)
         Me.MinimumSize = New System.Drawing.Size(260, 572)
-        Me.Name = "tab33"
+        Me.Name = "RhoTableForm"
         Me.Text = "Tabla de Rho"
         CType(Me.PlotBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class RhoTableForm
 
-    Private Sub tab33_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RhoTableForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

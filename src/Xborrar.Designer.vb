@@ -40,7 +40,7 @@ Partial Class xborrar
         '
         Me.DrawingArea.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.DrawingArea.Location = New System.Drawing.Point(109, 12)
-        Me.DrawingArea.Name = "area"
+        Me.DrawingArea.Name = "DrawingArea"
         Me.DrawingArea.Size = New System.Drawing.Size(337, 178)
         Me.DrawingArea.TabIndex = 0
         Me.DrawingArea.TabStop = False
