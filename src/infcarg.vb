@@ -102,24 +102,24 @@ Public Class infcarg
             Dim ames0(33) As Single
             Dim ames(33) As Single
             Dim alo0(33) As Single
-            Dim ares(33) As Single
-            Dim aip(33) As Single
+            Dim amed(33) As Single
+            Dim acalc(33) As Single
             For f = 0 To 32
                 ' Columns 2 and 3 of groups 3 to 35 (values 18 to 275) give the red and blue
                 ' resistivity curves. Columns 4 and 5 of the same groups feed the chargeability
                 ' graph below.
-                ares(f) = datos(18 + 8 * f)
-                aip(f) = datos(19 + 8 * f)
+                amed(f) = datos(18 + 8 * f)
+                acalc(f) = datos(19 + 8 * f)
             Next f
             ' Index 0 stays unused. Samples 1 to 33 are drawn, so the drawing loops below reach f
             ' + 2 = 33 at most.
             For f = 1 To 33
-                ames(f) = ares(f - 1)
+                ames(f) = amed(f - 1)
                 ' Base-10 logarithm. A reading of zero gives negative infinity and a negative
                 ' reading gives NaN. Text that is not a number raises an error before this point
                 ' and jumps to sal1.
                 ames(f) = Math.Log(ames(f)) / Math.Log(10)
-                alo0(f) = aip(f - 1)
+                alo0(f) = acalc(f - 1)
                 alo0(f) = Math.Log(alo0(f)) / Math.Log(10)
                 ' 33 pixels per decade, measured up from the bottom edge. 1 maps to y 167, 10 to
                 ' 134 and 100000 to 2, matching the 1 to 100K axis labels.
@@ -152,13 +152,13 @@ Public Class infcarg
             ctapizaip.DrawLine(lapizgrafo, 133, 0, 133, 167)
 
             For f = 0 To 32
-                ares(f) = datos(20 + 8 * f)
-                aip(f) = datos(21 + 8 * f)
+                amed(f) = datos(20 + 8 * f)
+                acalc(f) = datos(21 + 8 * f)
             Next f
             For f = 1 To 33
-                ames(f) = ares(f - 1)
+                ames(f) = amed(f - 1)
                 ames(f) = Math.Log(ames(f)) / Math.Log(10)
-                alo0(f) = aip(f - 1)
+                alo0(f) = acalc(f - 1)
                 alo0(f) = Math.Log(alo0(f)) / Math.Log(10)
                 ' Also 33 pixels per decade, but here 1 sits at y 133. So 0.1 maps to 166 and 1000
                 ' to 34, matching the 0.1 to 1K labels.
@@ -273,16 +273,16 @@ sal1:
             Dim ames0(33) As Single
             Dim ames(33) As Single
             Dim alo0(33) As Single
-            Dim ares(33) As Single
-            Dim aip(33) As Single
+            Dim amed(33) As Single
+            Dim acalc(33) As Single
             For f = 0 To 32
-                ares(f) = datos(18 + 8 * f)
-                aip(f) = datos(19 + 8 * f)
+                amed(f) = datos(18 + 8 * f)
+                acalc(f) = datos(19 + 8 * f)
             Next f
             For f = 1 To 33
-                ames(f) = ares(f - 1)
+                ames(f) = amed(f - 1)
                 ames(f) = Math.Log(ames(f)) / Math.Log(10)
-                alo0(f) = aip(f - 1)
+                alo0(f) = acalc(f - 1)
                 alo0(f) = Math.Log(alo0(f)) / Math.Log(10)
                 alogaux(f) = 167 - 33 * ames(f)
                 ames0(f) = 167 - 33 * alo0(f)
@@ -313,13 +313,13 @@ sal1:
             ctapizaip.DrawLine(lapizgrafo, 133, 0, 133, 167)
 
             For f = 0 To 32
-                ares(f) = datos(20 + 8 * f)
-                aip(f) = datos(21 + 8 * f)
+                amed(f) = datos(20 + 8 * f)
+                acalc(f) = datos(21 + 8 * f)
             Next f
             For f = 1 To 33
-                ames(f) = ares(f - 1)
+                ames(f) = amed(f - 1)
                 ames(f) = Math.Log(ames(f)) / Math.Log(10)
-                alo0(f) = aip(f - 1)
+                alo0(f) = acalc(f - 1)
                 alo0(f) = Math.Log(alo0(f)) / Math.Log(10)
                 alogaux(f) = 133 - 33 * ames(f)
                 ames0(f) = 133 - 33 * alo0(f)
